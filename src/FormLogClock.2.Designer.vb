@@ -1,0 +1,65 @@
+Partial Class FormLogClock
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButExit As Button
+    Friend WithEvents ButLogID As Button
+    Friend WithEvents labLogTimeLeft As Label
+    Friend WithEvents lblLeftID As Label
+    Friend WithEvents labLogTimeDue As Label
+    Friend WithEvents lblCallsign As Label
+    Friend WithEvents TimerRemain As Timer
+    Friend WithEvents ButTimerClr As Button
+    Friend WithEvents lblStatOp As Label
+    Friend WithEvents lblNextID As Label
+    Friend WithEvents lblStatus As Label
+    Friend WithEvents lblStatusOpTag As Label
+    Friend WithEvents lblStatusNumIDtag As Label
+    Friend WithEvents lblStatNumIDs As Label
+    Friend WithEvents lblPastIDsLogged As Label
+    Friend WithEvents OverTimer As Timer
+    Friend WithEvents ButHrMode As Button
+    Friend WithEvents ButLogMode As Button
+    Friend WithEvents ButVoice As Button
+    Friend WithEvents ButMorse As Button
+    Friend WithEvents ButSounds As Button
+    Friend WithEvents labPSID As Label
+    Friend WithEvents TimerBotLab As Timer
+    Friend WithEvents ButCS As Button
+    Friend WithEvents ProgressBarTE As ProgressBar
+    Friend WithEvents TimerPB As Timer
+    Friend WithEvents TimerLogButLock As Timer
+    Friend WithEvents TmrZones As Timer
+    Friend WithEvents lblHeaderID As Label
+    Friend WithEvents lblExZone1 As Label
+    Friend WithEvents lblExZone2 As Label
+    Friend WithEvents lblExZone3 As Label
+    Friend WithEvents ButBeeps As Button
+    Friend WithEvents lblLastID As Label
+    Friend WithEvents labLogTimeLast As Label
+    Friend WithEvents lblProgressStatus As Label
+    Friend WithEvents tbxBottomStatus As TextBox
+    Friend WithEvents lblTopZone As Label
+    Friend WithEvents lblTopTime As Label
+    Friend WithEvents lblTopDate As Label
+    Friend WithEvents lblBottomZone As Label
+    Friend WithEvents lblBottomTime As Label
+    Friend WithEvents lblBottomDate As Label
+    Friend WithEvents lblCurrentTime As Label
+    Friend WithEvents lblTimerStatus As Label
+    Friend WithEvents rb160 As RadioButton
+    Friend WithEvents rb80 As RadioButton
+    Friend WithEvents rb60 As RadioButton
+    Friend WithEvents rb40 As RadioButton
+    Friend WithEvents rb20 As RadioButton
+    Friend WithEvents rb10 As RadioButton
+    Friend WithEvents rb2m As RadioButton
+    Friend WithEvents rb70cm As RadioButton
+    Friend WithEvents rbOther As RadioButton
+    Friend WithEvents gbxSoundOpts As GroupBox
+    Friend WithEvents gbxBands As GroupBox
+    Friend WithEvents gbxNote As GroupBox
+    Friend WithEvents colDateLocal As ColumnHeader
+    Friend WithEvents colTimeLocal12 As ColumnHeader
+    Friend WithEvents colTimeLocal24 As ColumnHeader
+
+End Class

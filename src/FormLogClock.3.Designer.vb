@@ -1,0 +1,49 @@
+Partial Class FormLogClock
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents colDateUTC As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colTimeUTC12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colTimeUTC24 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvLog As System.Windows.Forms.ListView
+    Friend WithEvents gbxFreq As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbFreq As System.Windows.Forms.ComboBox
+    Friend WithEvents gbxModeType As System.Windows.Forms.GroupBox
+    Friend WithEvents rbModeOther As RadioButton
+    Friend WithEvents rbModeRTTY As RadioButton
+    Friend WithEvents rbModeDig As RadioButton
+    Friend WithEvents rbModeCW As RadioButton
+    Friend WithEvents rbModeSSB As RadioButton
+    Friend WithEvents gbxOtherOpts As GroupBox
+    Friend WithEvents ButPrint As Button
+    Friend WithEvents FormLogClockBindingSource As BindingSource
+    Friend WithEvents FormLogClockBindingSource1 As BindingSource
+    Friend WithEvents colFreq As ColumnHeader
+    Friend WithEvents colMode As ColumnHeader
+    Friend WithEvents colBand As ColumnHeader
+    Friend WithEvents colContacts As ColumnHeader
+    Friend WithEvents lblKHz As Label
+    Friend WithEvents gbxTimeOpts As GroupBox
+    Friend WithEvents lblBandPlan As Label
+    Friend WithEvents rb6m As RadioButton
+    Friend WithEvents lbx160 As ListBox
+    Friend WithEvents lbx80 As ListBox
+    Friend WithEvents lbx60 As ListBox
+    Friend WithEvents lbx10 As ListBox
+    Friend WithEvents lbx20 As ListBox
+    Friend WithEvents lbx40 As ListBox
+    Friend WithEvents lbx70cm As ListBox
+    Friend WithEvents lbx2m As ListBox
+    Friend WithEvents lbx6m As ListBox
+    Friend WithEvents lbxOther As ListBox
+    Friend WithEvents ButFreqAdd As Button
+    Friend WithEvents tbxFreq As TextBox
+    Friend WithEvents lbxContact As ListBox
+    Friend WithEvents ButContactAdd As Button
+    Friend WithEvents tbxContact As TextBox
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDialog1 As PrintDialog
+    Friend WithEvents PrintPreviewDialog1 As PrintPreviewDialog
+    Friend WithEvents ButPreview As Button
+    Friend WithEvents lblLicName As Label
+    Friend WithEvents ButFCC As Button
+End Class

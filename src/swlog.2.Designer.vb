@@ -1,0 +1,59 @@
+Partial Class swlog
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblHeader As System.Windows.Forms.Label
+    Friend WithEvents lblClockLocal As System.Windows.Forms.Label
+    Friend WithEvents lblClockUTC As System.Windows.Forms.Label
+    Friend WithEvents lblClockWorld As System.Windows.Forms.Label
+    Friend WithEvents lblClock1 As System.Windows.Forms.Label
+    Friend WithEvents lblClock2 As System.Windows.Forms.Label
+    Friend WithEvents lblClock3 As System.Windows.Forms.Label
+    Friend WithEvents cbxClockWorld As System.Windows.Forms.ComboBox
+    Friend WithEvents but1224 As System.Windows.Forms.Button
+    Friend WithEvents timMain As System.Windows.Forms.Timer
+    Friend WithEvents lblZoneLocal As System.Windows.Forms.Label
+    Friend WithEvents lblDateLocal As System.Windows.Forms.Label
+    Friend WithEvents lblDateUTC As System.Windows.Forms.Label
+    Friend WithEvents lblDateWorld As System.Windows.Forms.Label
+    Friend WithEvents lblUTC As System.Windows.Forms.Label
+    Friend WithEvents butExit As System.Windows.Forms.Button
+    Friend WithEvents lvLogswl As System.Windows.Forms.ListView
+    Friend WithEvents colFreqswl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colStationswl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colCityswl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colCountryswl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colModeswl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colBandswl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colSinposwl As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colLDate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colL12Start As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colL12End As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colUDate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colU12Start As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colU12End As System.Windows.Forms.ColumnHeader
+    Friend WithEvents grpUStimes As System.Windows.Forms.GroupBox
+    Friend WithEvents grpUTCtime As System.Windows.Forms.GroupBox
+    Friend WithEvents grpWorldtime As System.Windows.Forms.GroupBox
+    Friend WithEvents butPrint As System.Windows.Forms.Button
+    Friend WithEvents butPreview As System.Windows.Forms.Button
+    Friend WithEvents butLocalUTC As System.Windows.Forms.Button
+    Friend WithEvents grpLog As System.Windows.Forms.GroupBox
+    Friend WithEvents butEntryStart As System.Windows.Forms.Button
+    Friend WithEvents cbxOverall As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxPropagation As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxNoise As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxInterference As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSignal As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxStation As System.Windows.Forms.ComboBox
+    Friend WithEvents butBeeps As System.Windows.Forms.Button
+    Friend WithEvents grpTransmitter As System.Windows.Forms.GroupBox
+    Friend WithEvents cbxCity As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxCountry As System.Windows.Forms.ComboBox
+    Friend WithEvents grpFreqStation As System.Windows.Forms.GroupBox
+    Friend WithEvents grpSinpo As System.Windows.Forms.GroupBox
+    Friend WithEvents lblOverall As System.Windows.Forms.Label
+    Friend WithEvents lblPropagation As System.Windows.Forms.Label
+    Friend WithEvents lblNoise As System.Windows.Forms.Label
+    Friend WithEvents lblInterference As System.Windows.Forms.Label
+
+End Class
