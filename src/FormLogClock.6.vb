@@ -413,11 +413,10 @@ Partial Public Class FormLogClock
         ' picked up.
         grabLocalZone = TimeZoneInfo.Local
 
-        Dim gettz As String = grabLocalZone.StandardName
+        Dim gettz As String = WindowsZoneName(grabLocalZone)
 
-        ' StandardName is the standard-time name even during daylight time, so one name covers
-        ' both seasons. It is the name Windows reports, so any other spelling leads to the exit
-        ' below.
+        ' The Windows standard-time name stands even during daylight time, so one name covers
+        ' both seasons. Any other zone leads to the exit below.
         Select Case gettz
 
             Case "Eastern Standard Time"

@@ -357,16 +357,16 @@ Partial Public Class swlog
 
         ' Only these four Windows standard names are matched. Any other local zone leaves strSwlTZ
         ' and lblZoneLocal unchanged.
-        If grabLocalZone4.StandardName = "Eastern Standard Time" Then
+        If WindowsZoneName(grabLocalZone4) = "Eastern Standard Time" Then
             strSwlTZ = EasternStandDayStr
             lblZoneLocal.Text = strSwlTZ
-        ElseIf grabLocalZone4.StandardName = "Central Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone4) = "Central Standard Time" Then
             strSwlTZ = CentralStandDayStr
             lblZoneLocal.Text = strSwlTZ
-        ElseIf grabLocalZone4.StandardName = "Mountain Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone4) = "Mountain Standard Time" Then
             strSwlTZ = MountainStandDayStr
             lblZoneLocal.Text = strSwlTZ
-        ElseIf grabLocalZone4.StandardName = "Pacific Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone4) = "Pacific Standard Time" Then
             strSwlTZ = PacificStandDayStr
             lblZoneLocal.Text = strSwlTZ
         End If

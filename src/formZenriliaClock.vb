@@ -51,17 +51,17 @@ Public Class formZenriliaClock
         My.Computer.Audio.Play(My.Resources.C704, AudioPlayMode.Background)
     End Sub
     ''' <summary>
-    ''' Matches the local zone's StandardName exactly and case-sensitively. Any other name shows the
+    ''' Matches the local zone's Windows name exactly and case-sensitively. Any other name shows the
     ''' message and requests exit.
     ''' </summary>
     Private Sub GetZone()
-        If grabLocalZone2.StandardName = "Eastern Standard Time" Then
+        If WindowsZoneName(grabLocalZone2) = "Eastern Standard Time" Then
             strmcTZ = "Eastern"
-        ElseIf grabLocalZone2.StandardName = "Central Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone2) = "Central Standard Time" Then
             strmcTZ = "Central"
-        ElseIf grabLocalZone2.StandardName = "Mountain Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone2) = "Mountain Standard Time" Then
             strmcTZ = "Mountain"
-        ElseIf grabLocalZone2.StandardName = "Pacific Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone2) = "Pacific Standard Time" Then
             strmcTZ = "Pacific"
         Else
             'No other zones will work

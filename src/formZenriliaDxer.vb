@@ -85,7 +85,7 @@ Public Class formZenriliaDxer
 
     ''' <summary>
     ''' Sets dls4 from this computer and titles the local group box. The title changes only when the
-    ''' local StandardName exactly equals one of the four US names compared below. Any other name
+    ''' local zone's Windows name exactly equals one of the four US names compared below. Any other name
     ''' keeps the text "Local".
     ''' </summary>
     Private Sub SetStandDayZone()
@@ -110,15 +110,15 @@ Public Class formZenriliaDxer
             PacificST = "PACIFIC STANDARD TIME"
         End If
 
-        If grabLocalZone4.StandardName = "Eastern Standard Time" Then
+        If WindowsZoneName(grabLocalZone4) = "Eastern Standard Time" Then
             ' The text comes from the dls4 branch above, so it reads DAYLIGHT or STANDARD to match
             ' the local state.
             grbxLocal.Text = EasternST
-        ElseIf grabLocalZone4.StandardName = "Central Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone4) = "Central Standard Time" Then
             grbxLocal.Text = CentralST
-        ElseIf grabLocalZone4.StandardName = "Mountain Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone4) = "Mountain Standard Time" Then
             grbxLocal.Text = MountainST
-        ElseIf grabLocalZone4.StandardName = "Pacific Standard Time" Then
+        ElseIf WindowsZoneName(grabLocalZone4) = "Pacific Standard Time" Then
             grbxLocal.Text = PacificST
         End If
     End Sub
