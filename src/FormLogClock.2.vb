@@ -291,7 +291,7 @@ Partial Public Class FormLogClock
             lbx160.SelectedItem = "1800" 'Show first item on list box 160M
             strMode = "SSB"
             rbModeSSB.Checked = True
-            strBand = "160m"
+            strBand = "160"
             rb160.Checked = True
         End If
 
@@ -602,65 +602,65 @@ Partial Public Class FormLogClock
         ' The combo box holds every band edge, including 902000-928000, which only the Other list
         ' uses.
         cmbFreq.Items.Clear()
-        cmbFreq.Items.Add(1800)
-        cmbFreq.Items.Add(2000)
-        cmbFreq.Items.Add(3500)
-        cmbFreq.Items.Add(4000)
+        cmbFreq.Items.Add("1800")
+        cmbFreq.Items.Add("2000")
+        cmbFreq.Items.Add("3500")
+        cmbFreq.Items.Add("4000")
 
-        cmbFreq.Items.Add(5332)
-        cmbFreq.Items.Add(5405)
-        cmbFreq.Items.Add(7000)
-        cmbFreq.Items.Add(7300)
-        cmbFreq.Items.Add(14000)
-        cmbFreq.Items.Add(14350)
-        cmbFreq.Items.Add(28000)
-        cmbFreq.Items.Add(29700)
-        cmbFreq.Items.Add(50000)
-        cmbFreq.Items.Add(54000)
-        cmbFreq.Items.Add(144000)
-        cmbFreq.Items.Add(148000)
-        cmbFreq.Items.Add(420000)
-        cmbFreq.Items.Add(450000)
-        cmbFreq.Items.Add(902000)
-        cmbFreq.Items.Add(928000)
+        cmbFreq.Items.Add("5332")
+        cmbFreq.Items.Add("5405")
+        cmbFreq.Items.Add("7000")
+        cmbFreq.Items.Add("7300")
+        cmbFreq.Items.Add("14000")
+        cmbFreq.Items.Add("14350")
+        cmbFreq.Items.Add("28000")
+        cmbFreq.Items.Add("29700")
+        cmbFreq.Items.Add("50000")
+        cmbFreq.Items.Add("54000")
+        cmbFreq.Items.Add("144000")
+        cmbFreq.Items.Add("148000")
+        cmbFreq.Items.Add("420000")
+        cmbFreq.Items.Add("450000")
+        cmbFreq.Items.Add("902000")
+        cmbFreq.Items.Add("928000")
 
         ' lbx60 is not touched here, so its items stay as they were.
         lbx160.Items.Clear()
-        lbx160.Items.Add(1800)
-        lbx160.Items.Add(2000)
+        lbx160.Items.Add("1800")
+        lbx160.Items.Add("2000")
 
         lbx80.Items.Clear()
-        lbx80.Items.Add(3500)
-        lbx80.Items.Add(4000)
+        lbx80.Items.Add("3500")
+        lbx80.Items.Add("4000")
 
         lbx40.Items.Clear()
-        lbx40.Items.Add(7000)
-        lbx40.Items.Add(7300)
+        lbx40.Items.Add("7000")
+        lbx40.Items.Add("7300")
 
         lbx20.Items.Clear()
-        lbx20.Items.Add(14000)
-        lbx20.Items.Add(14300)
+        lbx20.Items.Add("14000")
+        lbx20.Items.Add("14350")
 
         lbx10.Items.Clear()
-        lbx10.Items.Add(28000)
-        lbx10.Items.Add(29700)
+        lbx10.Items.Add("28000")
+        lbx10.Items.Add("29700")
 
         lbx6m.Items.Clear()
-        lbx6m.Items.Add(50000)
-        lbx6m.Items.Add(54000)
+        lbx6m.Items.Add("50000")
+        lbx6m.Items.Add("54000")
 
         lbx2m.Items.Clear()
-        lbx2m.Items.Add(144000)
-        lbx2m.Items.Add(148000)
+        lbx2m.Items.Add("144000")
+        lbx2m.Items.Add("148000")
 
         lbx70cm.Items.Clear()
-        lbx70cm.Items.Add(420000)
-        lbx70cm.Items.Add(450000)
+        lbx70cm.Items.Add("420000")
+        lbx70cm.Items.Add("450000")
 
         ' The Other band list holds only the 902000-928000 kHz pair.
         lbxOther.Items.Clear()
-        lbxOther.Items.Add(902000)
-        lbxOther.Items.Add(928000)
+        lbxOther.Items.Add("902000")
+        lbxOther.Items.Add("928000")
 
     End Sub
 

@@ -414,13 +414,13 @@ Partial Public Class FormLogClock
         ' The contact text becomes the searchValue, and the rest of the query asks the service for
         ' JSONP.
         Dim accesscallfcc As String = tbxContact.Text + "&format=jsonp&jsonCallback=?"
-        Dim licnamestart As String
-        Dim licnameend As String
+        Dim licnamestart As Integer
+        Dim licnameend As Integer
         Dim licnamelenfcc As String
         Dim licnamefcc As String
 
         Try
-            Dim request As WebRequest = WebRequest.Create("https://data.fcc.gov/api/license-view/basicSearch/getLicenses?searchValue=" & (accesscallfcc))
+            Dim request As WebRequest = WebRequest.Create(My.Settings.strFccURL & (accesscallfcc))
 
             lblLicName.Text = "Extracting..."
 

@@ -84,6 +84,7 @@ Partial Public Class FormLogClock
 
     Private Sub FormLogClock_Load(sender As Object, e As EventArgs) Handles Me.Load
         loadcslist() 'where all callsigns in Dictionary file are loaded into lbx for auto-fill (Name of call is paramater)
+        If CDbl(dbiFreq) = 0 Then dbiFreq = "1800" ' first run: StartButtons shows 160m at 1800 kHz, as FormLogClock_Show sets it
         ' Runs after the callsign list has been loaded in the line above.
         Call StartButtons(sender, e)  'Action button enablment as appropriate for "default" conditions if any
     End Sub

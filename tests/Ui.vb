@@ -48,4 +48,47 @@ Public Module Ui
         Loop
     End Sub
 
+
+    ''' <summary>
+    ''' From inside Run: answers the next modal box (MsgBox, InputBox, a dialog) when it shows,
+    ''' typing the text first where one is given, and records its caption and text in Seen.
+    ''' </summary>
+    Public Sub AnswerNextDialog(answer As DialogResult, Optional typed As String = Nothing)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If Not f.Modal Then Continue For
+                                   t.Stop()
+                                   Dim all = AllControls(f)
+                                   Seen.Add(f.Text & ": " & String.Join(" ", all.Select(Function(c) c.Text)))
+                                   If typed IsNot Nothing Then all.OfType(Of TextBox)().First().Text = typed
+                                   Dim button = all.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
+                                   If button Is Nothing Then button = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer.ToString())
+                                   If button IsNot Nothing Then button.PerformClick() Else f.DialogResult = answer
+                                   Return
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Public ReadOnly Seen As New List(Of String)
+
+    Private Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each c As Control In parent.Controls
+            found.Add(c)
+            found.AddRange(AllControls(c))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Calls a private method of a form, as its own events do.</summary>
+    Public Function CallPrivate(target As Object, name As String, ParamArray args As Object()) As Object
+        Return target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Function
+
+    ''' <summary>Sets a private field of a form.</summary>
+    Public Sub SetPrivate(target As Object, name As String, value As Object)
+        target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
+    End Sub
 End Module

@@ -270,6 +270,15 @@ Namespace My
                 Me("blnBeepsSWL") = Value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://data.fcc.gov/api/license-view/basicSearch/getLicenses?searchValue=")>
+        Public ReadOnly Property strFccURL() As String
+            Get
+                Return CType(Me("strFccURL"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
