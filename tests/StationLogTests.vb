@@ -250,4 +250,19 @@ Public Class StationLogTests
                    Assert.Equal(2, File.ReadAllLines(HamLog).Length)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub PrintAndPreviewDrawTheLog()
+        WithNewLog(Sub(log)
+                       Dim pages = 0
+                       AddHandler log.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
+                       log.ButLogID.PerformClick()
+                       Dim printed = Ui.PrintedPdfs()
+                       Ui.AnswerNextDialog(DialogResult.OK)
+                       log.ButPrint.PerformClick()
+                       Ui.WaitForNewPdf(printed)
+                       Ui.AnswerNextDialog(DialogResult.Cancel)
+                       log.ButPreview.PerformClick()
+                       Assert.True(pages >= 2, "the preview draws the log")
+                   End Sub)
+    End Sub
 End Class

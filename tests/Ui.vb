@@ -91,4 +91,17 @@ Public Module Ui
     Public Sub SetPrivate(target As Object, name As String, value As Object)
         target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
     End Sub
+    ''' <summary>The PDFs that the stand-in printer has written (README).</summary>
+    Public Function PrintedPdfs() As String()
+        Dim folder = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Return If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
+    End Function
+
+    Public Sub WaitForNewPdf(before As String())
+        Dim stopAt = DateTime.Now.AddSeconds(30)
+        Do Until PrintedPdfs().Except(before).Any()
+            If DateTime.Now > stopAt Then Throw New TimeoutException("The stand-in printer wrote no PDF.")
+            Thread.Sleep(200)
+        Loop
+    End Sub
 End Module
