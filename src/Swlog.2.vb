@@ -315,7 +315,7 @@ Partial Public Class swlog
                 intLogCount = 0
             Else
                 lvLogswl.EnsureVisible(lvLogswl.Items.Count - 1)
-                intLogCount -= 1
+                intLogCount = lvLogswl.Items.Count
             End If
 
         Catch ex As Exception

@@ -67,7 +67,7 @@ Partial Public Class swlog
         cbxClockWorld.Items.Add("N. C.Asia (UTC +6:00 Hrs)")
         cbxClockWorld.Items.Add("N.Asia (UTC +7:00 Hrs)")
         cbxClockWorld.Items.Add("N.Asia East (UTC +8:00 Hrs)")
-        cbxClockWorld.Items.Add("Nepal (UTC -5:45 Hrs)")
+        cbxClockWorld.Items.Add("Nepal (UTC +5:45 Hrs)")
         cbxClockWorld.Items.Add("New Zealand (UTC +12:00 Hrs)")
         cbxClockWorld.Items.Add("Newfoundland (UTC -3:30 Hrs)")
         cbxClockWorld.Items.Add("Romance (UTC +1:00 Hrs)")
@@ -173,7 +173,7 @@ Partial Public Class swlog
             Case 19
                 OffSetInt = +480 'China (UTC +8:00 Hrs)
             Case 20
-                OffSetInt = +720 'Date Line (UTC -12:00 Hrs)
+                OffSetInt = -720 'Date Line (UTC -12:00 Hrs)
             Case 21
                 OffSetInt = +600 'E. Australia (UTC +10:00 Hrs)
             Case 22
@@ -219,7 +219,7 @@ Partial Public Class swlog
             Case 42
                 OffSetInt = +480 'N.Asia East (UTC +8:00 Hrs)
             Case 43
-                OffSetInt = +345 'Nepal (UTC -5:45 Hrs)
+                OffSetInt = +345 'Nepal (UTC +5:45 Hrs)
             Case 44
                 OffSetInt = +720 'New Zealand (UTC +12:00 Hrs)
             Case 45
@@ -353,10 +353,7 @@ Partial Public Class swlog
             cbxFreq.Text = "30"
             swlFreq = cbxFreq.Text
         Else
-            swlFreq = cbxFreq.Text
-            ShowBandCmb()
-            ShowModeCmb()
-            EntriesComeAlive()
+            FreqSet()
         End If
         ' butEntryEnd is enabled only while an entry is running (see StartEndCancel), so edits
         ' outside a running entry never reach EntryChanged. The same test guards every Leave
@@ -381,6 +378,7 @@ Partial Public Class swlog
                 Exit Sub
             End If
         Next
+        newFreqEntered()
         ShowBandCmb()
         ShowModeCmb()
         EntriesComeAlive()

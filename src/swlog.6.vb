@@ -38,7 +38,7 @@ Partial Public Class swlog
             Dim response As MsgBoxResult
             response = MsgBox("Delete Log Entry?" & vbCrLf & "This Can Not Be Undone!", MsgBoxStyle.OkCancel, "Delete Entry")
             If response = MsgBoxResult.Ok Then
-                For i As Integer = 0 To lvLogswl.SelectedItems.Count - 1
+                For i As Integer = lvLogswl.SelectedItems.Count - 1 To 0 Step -1
                     Me.lvLogswl.SelectedItems.Item(i).Remove()
                     If lvLogswl.Items.Count = 0 Then
                         intLogCount = 0
@@ -78,9 +78,9 @@ Partial Public Class swlog
         cbxCountry.Text = ""
         cbxCountry.SelectedText = Me.lvLogswl.FocusedItem.SubItems(3).Text
         ShowBandCmb()
-        cbxBand.SelectedText = Me.lvLogswl.FocusedItem.SubItems(4).Text
+        cbxBand.SelectedItem = Me.lvLogswl.FocusedItem.SubItems(4).Text
         ShowModeCmb()
-        cbxMode.SelectedText = Me.lvLogswl.FocusedItem.SubItems(5).Text
+        cbxMode.SelectedItem = Me.lvLogswl.FocusedItem.SubItems(5).Text
         swlInt = -1
         ' sinpoArr(4) has five slots, 0 to 4. The report must be at most five characters, because
         ' a sixth would index past the array. A shorter report leaves the last slots as Nothing.
@@ -472,6 +472,7 @@ Partial Public Class swlog
         ' Writes the box straight into the focused entry's frequency column. Leaving after a click
         ' without typing stores an empty frequency, because the click cleared the box.
         lvLogswl.Items.Item(lvLogswl.FocusedItem.Index).SubItems(0).Text = swlFreq
+        If Not cbxFreq.Items.Contains(swlFreq) Then EditAddFreq()
     End Sub
 
     Private Sub tbxEditFreq_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbxEditFreq.KeyPress

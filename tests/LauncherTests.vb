@@ -4,6 +4,7 @@ Public Class LauncherTests
     <Fact>
     Public Sub LauncherButtonsOpenTheirWindows()
         Ui.Run(Sub()
+                   IO.File.Delete("C:\KB3SWWlogs\SWLlog.txt")
                    Dim launcher = MyProject.Forms.StartUpOptions
                    launcher.Show()
                    launcher.ButSWLLog.PerformClick()

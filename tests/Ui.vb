@@ -2,6 +2,9 @@
 Imports System.IO
 Imports System.Threading
 
+' The forms share one UI thread and one working folder: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Module Ui
     Private ReadOnly host As Control
     Public ReadOnly WorkFolder As String = Path.Combine(Path.GetTempPath(), "rallavo-tests-" & Process.GetCurrentProcess().Id)
@@ -35,7 +38,17 @@ Public Module Ui
                                              failure = ex
                                          End Try
                                      End Sub)
-        If Not call1.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The UI thread did not finish within a minute.")
+        If Not call1.AsyncWaitHandle.WaitOne(30000) Then
+            ' A box that nobody answers would block every later test: close it and say which it was.
+            Dim open = ""
+            host.BeginInvoke(Sub()
+                                 For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
+                                     open &= f.Text & "; "
+                                     f.DialogResult = DialogResult.Cancel
+                                 Next
+                             End Sub).AsyncWaitHandle.WaitOne(5000)
+            Throw New TimeoutException("The UI thread did not finish; open boxes: " & open)
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
@@ -55,9 +68,12 @@ Public Module Ui
     ''' </summary>
     Public Sub AnswerNextDialog(answer As DialogResult, Optional typed As String = Nothing)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
+        Dim shown As Form = Nothing
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
                                    If Not f.Modal Then Continue For
+                                   ' Answered on the tick after it shows, once it has drawn itself.
+                                   If f IsNot shown Then shown = f : Return
                                    t.Stop()
                                    Dim all = AllControls(f)
                                    Seen.Add(f.Text & ": " & String.Join(" ", all.Select(Function(c) c.Text)))
