@@ -256,6 +256,7 @@ Public Class StopWatch
         y = 0
         labStopWatch.ForeColor = Color.Lime
         labStopWatch.Text = "00:00:00.00"
+        Stopwatch.Reset()
         blnStop = False
         grpAll.Visible = False
         grpPrint.Visible = False

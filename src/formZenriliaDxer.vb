@@ -911,8 +911,8 @@ Public Class formZenriliaDxer
 
     Private Sub ESouthAmerica()
         ZoneStr = "E. South America"
-        OffSetInt = 360
-        OffSetStr = "UTC +6:00 Hrs."
+        OffSetInt = -180
+        OffSetStr = "UTC -3:00 Hrs."
     End Sub
 
     Private Sub Egypt()

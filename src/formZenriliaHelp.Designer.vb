@@ -329,6 +329,7 @@ Partial Class formZenriliaHelp
         Me.lbxInfo.Name = "lbxInfo"
         Me.lbxInfo.Size = New System.Drawing.Size(716, 388)
         Me.lbxInfo.TabIndex = 14
+        Me.lbxInfo.Visible = False
         '
         'lbxSWLtips
         '
@@ -340,6 +341,7 @@ Partial Class formZenriliaHelp
         Me.lbxSWLtips.Name = "lbxSWLtips"
         Me.lbxSWLtips.Size = New System.Drawing.Size(716, 388)
         Me.lbxSWLtips.TabIndex = 16
+        Me.lbxSWLtips.Visible = False
         '
         'lbxDisclaimer
         '
@@ -351,6 +353,7 @@ Partial Class formZenriliaHelp
         Me.lbxDisclaimer.Name = "lbxDisclaimer"
         Me.lbxDisclaimer.Size = New System.Drawing.Size(716, 388)
         Me.lbxDisclaimer.TabIndex = 103
+        Me.lbxDisclaimer.Visible = False
         '
         'lblVersion
         '

@@ -12,7 +12,7 @@ Public Class StationLogTests
         MySettings.Default.Reset()
         If answerWelcome Then Ui.AnswerNextDialog(DialogResult.OK)
         MyProject.Forms.StartUpOptions.Show()
-        MyProject.Forms.StartUpOptions.ButStationLog.PerformClick()
+        Ui.Launcher().ButStationLog.PerformClick()
         Application.DoEvents()
         Return MyProject.Forms.FormLogClock
     End Function

@@ -21,7 +21,7 @@ Public Class SwlLogTests
         End If
         MySettings.Default.Reset()
         MyProject.Forms.StartUpOptions.Show()
-        MyProject.Forms.StartUpOptions.ButSWLLog.PerformClick()
+        Ui.Launcher().ButSWLLog.PerformClick()
         Application.DoEvents()
         Return MyProject.Forms.swlog
     End Function
@@ -162,7 +162,7 @@ Public Class SwlLogTests
                    Dim saved = File.ReadAllLines(LogFile)
                    Assert.Equal(3, saved.Length)
                    Ui.AnswerNextDialog(DialogResult.OK)
-                   MyProject.Forms.StartUpOptions.ButSWLLog.PerformClick()
+                   Ui.Launcher().ButSWLLog.PerformClick()
                    Application.DoEvents()
                    Dim reopened = MyProject.Forms.swlog
                    Assert.Equal({"5000", "7490", "9420"}, reopened.lvLogswl.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))

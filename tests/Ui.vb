@@ -77,8 +77,8 @@ Public Module Ui
                                    t.Stop()
                                    Dim all = AllControls(f)
                                    Seen.Add(f.Text & ": " & String.Join(" ", all.Select(Function(c) c.Text)))
-                                   If typed IsNot Nothing Then all.OfType(Of TextBox)().First().Text = typed
-                                   Dim button = all.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
+                                   If typed IsNot Nothing Then all.First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).Text = typed
+                                   Dim button = all.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer OrElse (answer = DialogResult.OK AndAlso b.Text.Replace("&", "") = "Save"))
                                    If button Is Nothing Then button = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer.ToString())
                                    If button IsNot Nothing Then button.PerformClick() Else f.DialogResult = answer
                                    Return
@@ -120,4 +120,9 @@ Public Module Ui
             Thread.Sleep(200)
         Loop
     End Sub
+    ''' <summary>The launcher, shown as the program starts it.</summary>
+    Public Function Launcher() As StartUpOptions
+        RALLAVO.My.MyProject.Forms.StartUpOptions.Show()
+        Return RALLAVO.My.MyProject.Forms.StartUpOptions
+    End Function
 End Module

@@ -10,7 +10,7 @@ Public Class ZoneTests
     Public Sub MegaClockShowsTheCentralZone()
         Ui.Run(Sub()
                    MyProject.Forms.StartUpOptions.Show()
-                   MyProject.Forms.StartUpOptions.ButMegaClock.PerformClick()
+                   Ui.Launcher().ButMegaClock.PerformClick()
                    Dim clock = MyProject.Forms.formZenriliaClock
                    Assert.Equal(Central("CENTRAL STANDARD TIME", "CENTRAL DAYLIGHT TIME"), clock.lblmcTZ.Text)
                    Assert.StartsWith("EASTERN", clock.lblmcOT1.Text)
