@@ -253,16 +253,8 @@ Public Class StationLogTests
     <Fact>
     Public Sub PrintAndPreviewDrawTheLog()
         WithNewLog(Sub(log)
-                       Dim pages = 0
-                       AddHandler log.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
                        log.ButLogID.PerformClick()
-                       Dim printed = Ui.PrintedPdfs()
-                       Ui.AnswerNextDialog(DialogResult.OK)
-                       log.ButPrint.PerformClick()
-                       Ui.WaitForNewPdf(printed)
-                       Ui.AnswerNextDialog(DialogResult.Cancel)
-                       log.ButPreview.PerformClick()
-                       Assert.True(pages >= 2, "the preview draws the log")
+                       Ui.PrintThenPreview(log.PrintDocument1, log.ButPrint, log.ButPreview)
                    End Sub)
     End Sub
 End Class

@@ -204,15 +204,7 @@ Public Class SwlLogTests
     Public Sub PrintAndPreviewDrawTheLog()
         Ui.Run(Sub()
                    Dim swl = OpenSwl(Row("9650", "BBC", "31M", "AM"))
-                   Dim pages = 0
-                   AddHandler swl.PrintDocument2.PrintPage, Sub(sender, e) pages += 1
-                   Dim printed = Ui.PrintedPdfs()
-                   Ui.AnswerNextDialog(DialogResult.OK)
-                   swl.butPrint.PerformClick()
-                   Ui.WaitForNewPdf(printed)
-                   Ui.AnswerNextDialog(DialogResult.Cancel)
-                   swl.butPreview.PerformClick()
-                   Assert.True(pages >= 2, "the preview draws the log")
+                   Ui.PrintThenPreview(swl.PrintDocument2, swl.butPrint, swl.butPreview)
                    swl.Close()
                End Sub)
     End Sub

@@ -76,15 +76,7 @@ Public Class TimerTests
                    sw.butELstart.PerformClick()
                    RunFor(sw, 20)
                    sw.butELstop.PerformClick()
-                   Dim pages = 0
-                   AddHandler sw.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
-                   Dim printed = Ui.PrintedPdfs()
-                   Ui.AnswerNextDialog(DialogResult.OK)
-                   sw.butPrint.PerformClick()
-                   Ui.WaitForNewPdf(printed)
-                   Ui.AnswerNextDialog(DialogResult.Cancel)
-                   sw.butPreview.PerformClick()
-                   Assert.True(pages >= 2, "the preview draws the times")
+                   Ui.PrintThenPreview(sw.PrintDocument1, sw.butPrint, sw.butPreview)
                    Dim stopTime = sw.labStopWatch.Text
                    Ui.AnswerNextDialog(DialogResult.OK, saved)
                    sw.butStopSave.PerformClick()

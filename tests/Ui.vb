@@ -125,4 +125,19 @@ Public Module Ui
         RALLAVO.My.MyProject.Forms.StartUpOptions.Show()
         Return RALLAVO.My.MyProject.Forms.StartUpOptions
     End Function
+    ''' <summary>
+    ''' PRINT on the stand-in printer, then PREVIEW: both must draw the document. (Under Mono a
+    ''' preview leaves the document printing nowhere, so the print goes first.)
+    ''' </summary>
+    Public Sub PrintThenPreview(document As Drawing.Printing.PrintDocument, print As Button, preview As Button)
+        Dim pages = 0
+        AddHandler document.PrintPage, Sub(sender, e) pages += 1
+        Dim printed = PrintedPdfs()
+        AnswerNextDialog(DialogResult.OK)
+        print.PerformClick()
+        WaitForNewPdf(printed)
+        AnswerNextDialog(DialogResult.Cancel)
+        preview.PerformClick()
+        Assert.True(pages >= 2, "the preview draws the document")
+    End Sub
 End Module
