@@ -5,8 +5,7 @@ Public Class ClockTests
     <Fact>
     Public Sub LauncherShowsItsClockAndVersion()
         Ui.Run(Sub()
-                   Dim launcher = MyProject.Forms.StartUpOptions
-                   launcher.Show()
+                   Dim launcher = Ui.Launcher()
                    Ui.CallPrivate(launcher, "Timer1_Tick", launcher, EventArgs.Empty)
                    Assert.InRange(Date.Parse(launcher.lblTime.Text).TimeOfDay, Date.Now.TimeOfDay.Add(TimeSpan.FromSeconds(-2)), Date.Now.TimeOfDay)
                    Assert.Equal("Version " & System.Windows.Forms.Application.ProductVersion, launcher.lblVersion.Text)

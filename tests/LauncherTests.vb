@@ -5,8 +5,7 @@ Public Class LauncherTests
     Public Sub LauncherButtonsOpenTheirWindows()
         Ui.Run(Sub()
                    IO.File.Delete("C:\KB3SWWlogs\SWLlog.txt")
-                   Dim launcher = MyProject.Forms.StartUpOptions
-                   launcher.Show()
+                   Dim launcher = Ui.Launcher()
                    launcher.ButSWLLog.PerformClick()
                    Assert.True(MyProject.Forms.swlog.Visible)
                    Assert.Equal(Color.Lime, launcher.ButSWLLog.ForeColor)

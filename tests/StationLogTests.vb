@@ -11,7 +11,6 @@ Public Class StationLogTests
         If Not File.Exists(Contacts) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LogClock", "LookUpPast.txt"), Contacts)
         MySettings.Default.Reset()
         If answerWelcome Then Ui.AnswerNextDialog(DialogResult.OK)
-        MyProject.Forms.StartUpOptions.Show()
         Ui.Launcher().ButStationLog.PerformClick()
         Application.DoEvents()
         Return MyProject.Forms.FormLogClock

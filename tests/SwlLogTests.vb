@@ -20,7 +20,6 @@ Public Class SwlLogTests
             Ui.AnswerNextDialog(DialogResult.OK)
         End If
         MySettings.Default.Reset()
-        MyProject.Forms.StartUpOptions.Show()
         Ui.Launcher().ButSWLLog.PerformClick()
         Application.DoEvents()
         Return MyProject.Forms.swlog

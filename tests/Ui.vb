@@ -52,16 +52,6 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
-    ''' <summary>Lets the UI thread handle its messages for a while (timers, painting).</summary>
-    Public Sub Pump(milliseconds As Integer)
-        Dim stopAt = DateTime.Now.AddMilliseconds(milliseconds)
-        Do While DateTime.Now < stopAt
-            Run(Sub() Application.DoEvents())
-            Thread.Sleep(20)
-        Loop
-    End Sub
-
-
     ''' <summary>
     ''' From inside Run: answers the next modal box (MsgBox, InputBox, a dialog) when it shows,
     ''' typing the text first where one is given, and records its caption and text in Seen.
@@ -108,12 +98,12 @@ Public Module Ui
         target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
     End Sub
     ''' <summary>The PDFs that the stand-in printer has written (README).</summary>
-    Public Function PrintedPdfs() As String()
+    Private Function PrintedPdfs() As String()
         Dim folder = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Return If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
     End Function
 
-    Public Sub WaitForNewPdf(before As String())
+    Private Sub WaitForNewPdf(before As String())
         Dim stopAt = DateTime.Now.AddSeconds(30)
         Do Until PrintedPdfs().Except(before).Any()
             If DateTime.Now > stopAt Then Throw New TimeoutException("The stand-in printer wrote no PDF.")

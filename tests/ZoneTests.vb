@@ -9,7 +9,6 @@ Public Class ZoneTests
     <Fact>
     Public Sub MegaClockShowsTheCentralZone()
         Ui.Run(Sub()
-                   MyProject.Forms.StartUpOptions.Show()
                    Ui.Launcher().ButMegaClock.PerformClick()
                    Dim clock = MyProject.Forms.formZenriliaClock
                    Assert.Equal(Central("CENTRAL STANDARD TIME", "CENTRAL DAYLIGHT TIME"), clock.lblmcTZ.Text)
