@@ -122,6 +122,7 @@ Partial Public Class FormLogClock
         labLogTimeDue.Text = strlogtimedue
         labLogTimeDue.ForeColor = Color.Lime
         labLogTimeDue.Visible = True
+        lblNextID.Text = "NEXT ID DUE BY"
         lblNextID.Visible = True
         lblLastID.Visible = True
 
@@ -131,6 +132,7 @@ Partial Public Class FormLogClock
         labLogTimeLeft.Text = "" ' no time left so cleared
         labLogTimeLeft.ForeColor = Color.Lime
         labLogTimeLeft.Visible = True
+        lblLeftID.Text = "OVERDUE IN"
         lblLeftID.Visible = True
         lblProgressStatus.Visible = True
         ProgressBarTE.Value = 0
@@ -506,6 +508,7 @@ Partial Public Class FormLogClock
             ' The settings chosen in the dialog are copied back so that the selected printer is
             ' used.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            PrintDocument1.PrintController = New StandardPrintController()
             PrintDocument1.Print()
         End If
 
@@ -642,14 +645,13 @@ Partial Public Class FormLogClock
 
                 If item = filterfreq Then 'Then a match is found
 
-                    ' The ranges are in kHz. The 160 m and 80 m upper edges are exclusive, and the
-                    ' others are inclusive.
-                    If dbiFreq >= 1800 And dbiFreq < 2000 Then
+                    ' The ranges are in kHz, both edges inclusive.
+                    If dbiFreq >= 1800 And dbiFreq <= 2000 Then
                         lbx160.Visible = True
                         lbx160.Focus()
                         lbx160.SelectedItem = tbxFreq.Text
                         rb160.Checked = True
-                    ElseIf dbiFreq >= 3500 And dbiFreq < 4000 Then
+                    ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
                         lbx80.Visible = True
                         lbx80.Focus()
                         lbx80.SelectedItem = tbxFreq.Text
@@ -706,14 +708,14 @@ Partial Public Class FormLogClock
             Next item
 
             ' A frequency outside every listed range goes to the Other list.
-            If dbiFreq >= 1800 And dbiFreq < 2000 Then
+            If dbiFreq >= 1800 And dbiFreq <= 2000 Then
                 lbx160.Visible = True
                 lbx160.Items.Add(tbxFreq.Text)
                 lbx160.Focus()
                 lbx160.SelectedItem = tbxFreq.Text
                 rb160.Checked = True
                 'LF BREAK
-            ElseIf dbiFreq >= 3500 And dbiFreq < 4000 Then
+            ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
                 lbx80.Visible = True
                 lbx80.Items.Add(tbxFreq.Text)
                 lbx80.Focus()

@@ -49,17 +49,16 @@ Partial Public Class FormLogClock
             ' check. A match only reselects the existing entry in its band list and adds nothing.
             For Each item As String In cmbFreq.Items
                 If item = strNewFreq Then
-                    ' Band edges are in kHz. The lower edge is always inclusive. The 160 and 80
-                    ' metre upper edges are exclusive and the rest are inclusive, so 2000 and 4000
-                    ' fall through to Other. Any value outside every range also goes to Other.
+                    ' Band edges are in kHz, both edges inclusive. Any value outside every range goes to
+                    ' Other.
                     ' These ranges must stay the same as those in the add path below.
-                    If dbiFreq >= 1800 And dbiFreq < 2000 Then
+                    If dbiFreq >= 1800 And dbiFreq <= 2000 Then
                         lbx160.Visible = True
                         lbx160.Focus()
                         lbx160.SelectedItem = tbxFreq.Text
                         rb160.Checked = True
 
-                    ElseIf dbiFreq >= 3500 And dbiFreq < 4000 Then
+                    ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
                         lbx80.Visible = True
                         lbx80.Focus()
                         lbx80.SelectedItem = tbxFreq.Text
@@ -125,14 +124,14 @@ Partial Public Class FormLogClock
 
             'below this line only gets activated when the frequency being added is not found in the listbox/combobox scrollbar items
 
-            If dbiFreq >= 1800 And dbiFreq < 2000 Then
+            If dbiFreq >= 1800 And dbiFreq <= 2000 Then
                 lbx160.Visible = True
                 lbx160.Items.Add(tbxFreq.Text)
                 lbx160.Focus()
                 lbx160.SelectedItem = tbxFreq.Text
                 rb160.Checked = True
 
-            ElseIf dbiFreq >= 3500 And dbiFreq < 4000 Then
+            ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
                 lbx80.Visible = True
                 lbx80.Items.Add(tbxFreq.Text)
                 lbx80.Focus()

@@ -354,6 +354,7 @@ Public Class StopWatch
             ' The settings are copied again after OK so that choices made in the dialog reach the
             ' document.
             Me.PrintDocument1.PrinterSettings = Me.PrintDialog1.PrinterSettings
+            Me.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
             Me.PrintDocument1.Print()
         End If
 

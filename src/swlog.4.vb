@@ -419,6 +419,7 @@ Partial Public Class swlog
 
         If (pnlLog.ShowDialog = DialogResult.OK) Then
             PrintDocument2.PrinterSettings = pnlLog.PrinterSettings
+            PrintDocument2.PrintController = New StandardPrintController()
             PrintDocument2.Print()
         End If
 

@@ -11,6 +11,7 @@ Public Class HelpTests
                    Dim help = MyProject.Forms.formZenriliaHelp
                    Dim topics = {help.lbxStationLog, help.lbxSWLog, help.lbxMegaClock, help.lbxDXers, help.lbxStopWatch, help.lbxCountDown, help.lbxInfo, help.lbxSWLtips, help.lbxDisclaimer}
                    Assert.Equal({help.lbxStationLog}, topics.Where(Function(t) t.Visible))
+                   Assert.NotEqual(help.BackColor, help.lbxStationLog.BackColor)
                    help.ButDisclaimer.PerformClick()
                    Assert.Equal({help.lbxDisclaimer}, topics.Where(Function(t) t.Visible))
                    Assert.Equal(Color.Lime, help.ButDisclaimer.ForeColor)

@@ -101,6 +101,10 @@ Public Class StationLogTests
                        Assert.Contains(Ui.Seen, Function(s) s.StartsWith("Still Rag-Chewing?"))
                        Assert.Equal("TIMER CLEARED", log.tbxBottomStatus.Text)
                        Assert.False(log.OverTimer.Enabled)
+                       ' The next ID shows the normal captions again.
+                       Ui.CallPrivate(log, "TimerLogButLock_Tick", log, EventArgs.Empty)
+                       log.ButLogID.PerformClick()
+                       Assert.Equal({"NEXT ID DUE BY", "OVERDUE IN"}, {log.lblNextID.Text, log.lblLeftID.Text})
                    End Sub)
     End Sub
 
@@ -172,6 +176,17 @@ Public Class StationLogTests
                        log.rbModeCW.Checked = True
                        log.ButLogID.PerformClick()
                        Assert.Equal({"14074.100", "CW", "20"}, log.lvLog.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(6).Take(3).Select(Function(s) s.Text))
+                       ' The upper edges 2000 and 4000 belong to 160 m and 80 m, by Enter and by the add button.
+                       log.tbxFreq.Text = "2000"
+                       Ui.CallPrivate(log, "tbxFreq_KeyDown", log.tbxFreq, New KeyEventArgs(Keys.Enter))
+                       Assert.True(log.rb160.Checked)
+                       Assert.Equal("2000", log.tbxFreq.Text)
+                       log.tbxFreq.Text = "4000"
+                       log.ButFreqAdd.PerformClick()
+                       Assert.True(log.rb80.Checked)
+                       Ui.CallPrivate(log, "TimerLogButLock_Tick", log, EventArgs.Empty)
+                       log.ButLogID.PerformClick()
+                       Assert.Equal({"4000", "CW", "80"}, log.lvLog.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(6).Take(3).Select(Function(s) s.Text))
                    End Sub)
     End Sub
 
@@ -253,7 +268,7 @@ Public Class StationLogTests
     Public Sub PrintAndPreviewDrawTheLog()
         WithNewLog(Sub(log)
                        log.ButLogID.PerformClick()
-                       Ui.PrintThenPreview(log.PrintDocument1, log.ButPrint, log.ButPreview)
+                       Ui.PreviewPrintPreview(log.PrintDocument1, log.ButPrint, log.ButPreview)
                    End Sub)
     End Sub
 End Class

@@ -203,7 +203,7 @@ Public Class SwlLogTests
     Public Sub PrintAndPreviewDrawTheLog()
         Ui.Run(Sub()
                    Dim swl = OpenSwl(Row("9650", "BBC", "31M", "AM"))
-                   Ui.PrintThenPreview(swl.PrintDocument2, swl.butPrint, swl.butPreview)
+                   Ui.PreviewPrintPreview(swl.PrintDocument2, swl.butPrint, swl.butPreview)
                    swl.Close()
                End Sub)
     End Sub

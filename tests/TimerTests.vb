@@ -76,7 +76,7 @@ Public Class TimerTests
                    sw.butELstart.PerformClick()
                    RunFor(sw, 20)
                    sw.butELstop.PerformClick()
-                   Ui.PrintThenPreview(sw.PrintDocument1, sw.butPrint, sw.butPreview)
+                   Ui.PreviewPrintPreview(sw.PrintDocument1, sw.butPrint, sw.butPreview)
                    Dim stopTime = sw.labStopWatch.Text
                    Ui.AnswerNextDialog(DialogResult.OK, saved)
                    sw.butStopSave.PerformClick()

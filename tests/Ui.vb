@@ -116,18 +116,20 @@ Public Module Ui
         Return RALLAVO.My.MyProject.Forms.StartUpOptions
     End Function
     ''' <summary>
-    ''' PRINT on the stand-in printer, then PREVIEW: both must draw the document. (Under Mono a
-    ''' preview leaves the document printing nowhere, so the print goes first.)
+    ''' PREVIEW, PRINT on the stand-in printer, then PREVIEW again: each must draw the document, and
+    ''' the print after the preview must reach the printer.
     ''' </summary>
-    Public Sub PrintThenPreview(document As Drawing.Printing.PrintDocument, print As Button, preview As Button)
+    Public Sub PreviewPrintPreview(document As Drawing.Printing.PrintDocument, print As Button, preview As Button)
         Dim pages = 0
         AddHandler document.PrintPage, Sub(sender, e) pages += 1
+        AnswerNextDialog(DialogResult.Cancel)
+        preview.PerformClick()
         Dim printed = PrintedPdfs()
         AnswerNextDialog(DialogResult.OK)
         print.PerformClick()
         WaitForNewPdf(printed)
         AnswerNextDialog(DialogResult.Cancel)
         preview.PerformClick()
-        Assert.True(pages >= 2, "the preview draws the document")
+        Assert.True(pages >= 3, "preview, print and preview draw the document")
     End Sub
 End Module
