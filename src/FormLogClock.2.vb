@@ -8,6 +8,7 @@ Partial Public Class FormLogClock
     ''' Mountain and Pacific have twin methods that differ only in zone names and offsets.
     ''' </summary>
     Private Sub CentralZone(sender As Object, e As EventArgs)
+        Static blnRecalled As Boolean
 
         dateLocalNow = Date.Now()
         utcNow = Date.UtcNow
@@ -16,11 +17,12 @@ Partial Public Class FormLogClock
         dls = ctz.IsDaylightSavingTime(Now)
 
         ' Compares formatted text, so this only matches under a culture whose long time pattern
-        ' yields exactly this string. When it matches, the method runs again from the top and
+        ' yields exactly this string. When it matches, the method runs once more from the top and
         ' re-reads the clock and the zone state.
-        If dateLocalNow.ToLongTimeString = "2:00:00 AM" Then
-
+        If dateLocalNow.ToLongTimeString = "2:00:00 AM" And Not blnRecalled Then
+            blnRecalled = True
             CentralZone(sender, e)
+            blnRecalled = False
         End If
 
         If dls Then
@@ -96,6 +98,7 @@ Partial Public Class FormLogClock
 
 #Region "OtherZones"
     Private Sub MountainZone(sender As Object, e As EventArgs)
+        Static blnRecalled As Boolean
 
         dateLocalNow = Date.Now()
         utcNow = Date.UtcNow
@@ -103,9 +106,10 @@ Partial Public Class FormLogClock
 
         dls = ctz.IsDaylightSavingTime(Now)
 
-        If dateLocalNow.ToLongTimeString = "2:00:00 AM" Then
-
+        If dateLocalNow.ToLongTimeString = "2:00:00 AM" And Not blnRecalled Then
+            blnRecalled = True
             MountainZone(sender, e)
+            blnRecalled = False
         End If
 
         If dls Then
@@ -178,6 +182,7 @@ Partial Public Class FormLogClock
     End Sub
 
     Private Sub PacificZone(sender As Object, e As EventArgs)
+        Static blnRecalled As Boolean
 
         dateLocalNow = Date.Now()
         utcNow = Date.UtcNow
@@ -185,9 +190,10 @@ Partial Public Class FormLogClock
 
         dls = ctz.IsDaylightSavingTime(Now)
 
-        If dateLocalNow.ToLongTimeString = "2:00:00 AM" Then
-
+        If dateLocalNow.ToLongTimeString = "2:00:00 AM" And Not blnRecalled Then
+            blnRecalled = True
             PacificZone(sender, e)
+            blnRecalled = False
         End If
 
         If dls Then
