@@ -232,9 +232,9 @@ Partial Class CountDown
         Me.labCDtime.Font = New System.Drawing.Font("Tahoma", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.labCDtime.ForeColor = System.Drawing.Color.White
         Me.labCDtime.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.labCDtime.Location = New System.Drawing.Point(101, 50)
+        Me.labCDtime.Location = New System.Drawing.Point(101, 47)
         Me.labCDtime.Name = "labCDtime"
-        Me.labCDtime.Size = New System.Drawing.Size(337, 69)
+        Me.labCDtime.Size = New System.Drawing.Size(337, 76)
         Me.labCDtime.TabIndex = 31
         Me.labCDtime.Text = "00:00:00"
         Me.labCDtime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

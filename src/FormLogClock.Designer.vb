@@ -179,9 +179,9 @@ Partial Class FormLogClock
         '
         Me.labLogTimeLeft.Font = New System.Drawing.Font("Tahoma", 42.0!)
         Me.labLogTimeLeft.ForeColor = System.Drawing.Color.LawnGreen
-        Me.labLogTimeLeft.Location = New System.Drawing.Point(904, 255)
+        Me.labLogTimeLeft.Location = New System.Drawing.Point(904, 252)
         Me.labLogTimeLeft.Name = "labLogTimeLeft"
-        Me.labLogTimeLeft.Size = New System.Drawing.Size(527, 60)
+        Me.labLogTimeLeft.Size = New System.Drawing.Size(527, 66)
         Me.labLogTimeLeft.TabIndex = 118
         Me.labLogTimeLeft.Text = "LogTimeLeft"
         Me.labLogTimeLeft.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -191,9 +191,9 @@ Partial Class FormLogClock
         '
         Me.labLogTimeDue.Font = New System.Drawing.Font("Tahoma", 42.0!)
         Me.labLogTimeDue.ForeColor = System.Drawing.Color.Lime
-        Me.labLogTimeDue.Location = New System.Drawing.Point(904, 120)
+        Me.labLogTimeDue.Location = New System.Drawing.Point(904, 117)
         Me.labLogTimeDue.Name = "labLogTimeDue"
-        Me.labLogTimeDue.Size = New System.Drawing.Size(527, 60)
+        Me.labLogTimeDue.Size = New System.Drawing.Size(527, 66)
         Me.labLogTimeDue.TabIndex = 116
         Me.labLogTimeDue.Text = "LogTimeDue"
         Me.labLogTimeDue.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -560,9 +560,9 @@ Partial Class FormLogClock
         '
         Me.labLogTimeLast.Font = New System.Drawing.Font("Tahoma", 42.0!)
         Me.labLogTimeLast.ForeColor = System.Drawing.Color.White
-        Me.labLogTimeLast.Location = New System.Drawing.Point(904, 188)
+        Me.labLogTimeLast.Location = New System.Drawing.Point(904, 185)
         Me.labLogTimeLast.Name = "labLogTimeLast"
-        Me.labLogTimeLast.Size = New System.Drawing.Size(527, 60)
+        Me.labLogTimeLast.Size = New System.Drawing.Size(527, 66)
         Me.labLogTimeLast.TabIndex = 117
         Me.labLogTimeLast.Text = "LogTimeLast"
         Me.labLogTimeLast.TextAlign = System.Drawing.ContentAlignment.TopCenter

@@ -102,9 +102,9 @@ Partial Class formZenriliaClock
         Me.lblmcLT.Font = New System.Drawing.Font("Tahoma", 72.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblmcLT.ForeColor = System.Drawing.Color.White
         Me.lblmcLT.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.lblmcLT.Location = New System.Drawing.Point(191, 138)
+        Me.lblmcLT.Location = New System.Drawing.Point(191, 134)
         Me.lblmcLT.Name = "lblmcLT"
-        Me.lblmcLT.Size = New System.Drawing.Size(768, 100)
+        Me.lblmcLT.Size = New System.Drawing.Size(768, 108)
         Me.lblmcLT.TabIndex = 103
         Me.lblmcLT.Text = "lblmcLT"
         Me.lblmcLT.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -115,9 +115,9 @@ Partial Class formZenriliaClock
         Me.lblmcUT.Font = New System.Drawing.Font("Tahoma", 72.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblmcUT.ForeColor = System.Drawing.Color.Yellow
         Me.lblmcUT.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.lblmcUT.Location = New System.Drawing.Point(191, 504)
+        Me.lblmcUT.Location = New System.Drawing.Point(191, 500)
         Me.lblmcUT.Name = "lblmcUT"
-        Me.lblmcUT.Size = New System.Drawing.Size(768, 100)
+        Me.lblmcUT.Size = New System.Drawing.Size(768, 108)
         Me.lblmcUT.TabIndex = 106
         Me.lblmcUT.Text = "lblmcUT"
         Me.lblmcUT.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -136,9 +136,9 @@ Partial Class formZenriliaDxer
         'labDXLocalTime
         '
         Me.labDXLocalTime.Font = New System.Drawing.Font("Tahoma", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.labDXLocalTime.Location = New System.Drawing.Point(4, 14)
+        Me.labDXLocalTime.Location = New System.Drawing.Point(4, 11)
         Me.labDXLocalTime.Name = "labDXLocalTime"
-        Me.labDXLocalTime.Size = New System.Drawing.Size(446, 70)
+        Me.labDXLocalTime.Size = New System.Drawing.Size(446, 76)
         Me.labDXLocalTime.TabIndex = 0
         Me.labDXLocalTime.Text = "Local"
         Me.labDXLocalTime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -147,9 +147,9 @@ Partial Class formZenriliaDxer
         '
         Me.labDxUtcTime.Font = New System.Drawing.Font("Tahoma", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.labDxUtcTime.ForeColor = System.Drawing.Color.Yellow
-        Me.labDxUtcTime.Location = New System.Drawing.Point(4, 14)
+        Me.labDxUtcTime.Location = New System.Drawing.Point(4, 11)
         Me.labDxUtcTime.Name = "labDxUtcTime"
-        Me.labDxUtcTime.Size = New System.Drawing.Size(446, 70)
+        Me.labDxUtcTime.Size = New System.Drawing.Size(446, 76)
         Me.labDxUtcTime.TabIndex = 1
         Me.labDxUtcTime.Text = "UTC"
         Me.labDxUtcTime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -246,9 +246,9 @@ Partial Class formZenriliaDxer
         'LabelTime0
         '
         Me.LabelTime0.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime0.Location = New System.Drawing.Point(6, 36)
+        Me.LabelTime0.Location = New System.Drawing.Point(6, 34)
         Me.LabelTime0.Name = "LabelTime0"
-        Me.LabelTime0.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime0.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime0.TabIndex = 4
         Me.LabelTime0.Text = "TIME 0"
         Me.LabelTime0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -315,9 +315,9 @@ Partial Class formZenriliaDxer
         'LabelTime1
         '
         Me.LabelTime1.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime1.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime1.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime1.Name = "LabelTime1"
-        Me.LabelTime1.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime1.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime1.TabIndex = 1
         Me.LabelTime1.Text = "TIME 1"
         Me.LabelTime1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -367,9 +367,9 @@ Partial Class formZenriliaDxer
         'LabelTime2
         '
         Me.LabelTime2.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime2.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime2.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime2.Name = "LabelTime2"
-        Me.LabelTime2.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime2.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime2.TabIndex = 1
         Me.LabelTime2.Text = "TIME 2"
         Me.LabelTime2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -419,9 +419,9 @@ Partial Class formZenriliaDxer
         'LabelTime3
         '
         Me.LabelTime3.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime3.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime3.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime3.Name = "LabelTime3"
-        Me.LabelTime3.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime3.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime3.TabIndex = 1
         Me.LabelTime3.Text = "TIME 3"
         Me.LabelTime3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -471,9 +471,9 @@ Partial Class formZenriliaDxer
         'LabelTime4
         '
         Me.LabelTime4.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime4.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime4.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime4.Name = "LabelTime4"
-        Me.LabelTime4.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime4.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime4.TabIndex = 1
         Me.LabelTime4.Text = "TIME 4"
         Me.LabelTime4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -523,9 +523,9 @@ Partial Class formZenriliaDxer
         'LabelTime5
         '
         Me.LabelTime5.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime5.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime5.Location = New System.Drawing.Point(6, 33)
         Me.LabelTime5.Name = "LabelTime5"
-        Me.LabelTime5.Size = New System.Drawing.Size(208, 30)
+        Me.LabelTime5.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime5.TabIndex = 1
         Me.LabelTime5.Text = "TIME 5"
         Me.LabelTime5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -575,9 +575,9 @@ Partial Class formZenriliaDxer
         'LabelTime6
         '
         Me.LabelTime6.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime6.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime6.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime6.Name = "LabelTime6"
-        Me.LabelTime6.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime6.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime6.TabIndex = 1
         Me.LabelTime6.Text = "TIME 6"
         Me.LabelTime6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -627,9 +627,9 @@ Partial Class formZenriliaDxer
         'LabelTime7
         '
         Me.LabelTime7.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime7.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime7.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime7.Name = "LabelTime7"
-        Me.LabelTime7.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime7.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime7.TabIndex = 1
         Me.LabelTime7.Text = "TIME 7"
         Me.LabelTime7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -679,9 +679,9 @@ Partial Class formZenriliaDxer
         'LabelTime8
         '
         Me.LabelTime8.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime8.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime8.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime8.Name = "LabelTime8"
-        Me.LabelTime8.Size = New System.Drawing.Size(205, 34)
+        Me.LabelTime8.Size = New System.Drawing.Size(205, 38)
         Me.LabelTime8.TabIndex = 1
         Me.LabelTime8.Text = "TIME 8"
         Me.LabelTime8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -731,9 +731,9 @@ Partial Class formZenriliaDxer
         'LabelTime9
         '
         Me.LabelTime9.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime9.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime9.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime9.Name = "LabelTime9"
-        Me.LabelTime9.Size = New System.Drawing.Size(205, 34)
+        Me.LabelTime9.Size = New System.Drawing.Size(205, 38)
         Me.LabelTime9.TabIndex = 1
         Me.LabelTime9.Text = "TIME 9"
         Me.LabelTime9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -783,9 +783,9 @@ Partial Class formZenriliaDxer
         'LabelTime10
         '
         Me.LabelTime10.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime10.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime10.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime10.Name = "LabelTime10"
-        Me.LabelTime10.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime10.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime10.TabIndex = 1
         Me.LabelTime10.Text = "TIME 10"
         Me.LabelTime10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -835,9 +835,9 @@ Partial Class formZenriliaDxer
         'LabelTime11
         '
         Me.LabelTime11.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime11.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime11.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime11.Name = "LabelTime11"
-        Me.LabelTime11.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime11.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime11.TabIndex = 1
         Me.LabelTime11.Text = "TIME 11"
         Me.LabelTime11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -887,9 +887,9 @@ Partial Class formZenriliaDxer
         'LabelTime12
         '
         Me.LabelTime12.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime12.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime12.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime12.Name = "LabelTime12"
-        Me.LabelTime12.Size = New System.Drawing.Size(205, 34)
+        Me.LabelTime12.Size = New System.Drawing.Size(205, 38)
         Me.LabelTime12.TabIndex = 1
         Me.LabelTime12.Text = "TIME 12"
         Me.LabelTime12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -939,9 +939,9 @@ Partial Class formZenriliaDxer
         'LabelTime13
         '
         Me.LabelTime13.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime13.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime13.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime13.Name = "LabelTime13"
-        Me.LabelTime13.Size = New System.Drawing.Size(205, 34)
+        Me.LabelTime13.Size = New System.Drawing.Size(205, 38)
         Me.LabelTime13.TabIndex = 1
         Me.LabelTime13.Text = "TIME 13"
         Me.LabelTime13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -991,9 +991,9 @@ Partial Class formZenriliaDxer
         'LabelTime14
         '
         Me.LabelTime14.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTime14.Location = New System.Drawing.Point(6, 37)
+        Me.LabelTime14.Location = New System.Drawing.Point(6, 35)
         Me.LabelTime14.Name = "LabelTime14"
-        Me.LabelTime14.Size = New System.Drawing.Size(208, 34)
+        Me.LabelTime14.Size = New System.Drawing.Size(208, 38)
         Me.LabelTime14.TabIndex = 1
         Me.LabelTime14.Text = "TIME 14"
         Me.LabelTime14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -175,10 +175,10 @@ Partial Class swlog
         '
         Me.lblClockLocal.Font = New System.Drawing.Font("Tahoma", 32.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblClockLocal.ForeColor = System.Drawing.Color.Lime
-        Me.lblClockLocal.Location = New System.Drawing.Point(13, 53)
+        Me.lblClockLocal.Location = New System.Drawing.Point(13, 50)
         Me.lblClockLocal.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblClockLocal.Name = "lblClockLocal"
-        Me.lblClockLocal.Size = New System.Drawing.Size(300, 47)
+        Me.lblClockLocal.Size = New System.Drawing.Size(300, 54)
         Me.lblClockLocal.TabIndex = 1
         Me.lblClockLocal.Text = "lblClockLocal"
         Me.lblClockLocal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -187,10 +187,10 @@ Partial Class swlog
         '
         Me.lblClockUTC.Font = New System.Drawing.Font("Tahoma", 32.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblClockUTC.ForeColor = System.Drawing.Color.Yellow
-        Me.lblClockUTC.Location = New System.Drawing.Point(22, 53)
+        Me.lblClockUTC.Location = New System.Drawing.Point(22, 50)
         Me.lblClockUTC.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblClockUTC.Name = "lblClockUTC"
-        Me.lblClockUTC.Size = New System.Drawing.Size(300, 47)
+        Me.lblClockUTC.Size = New System.Drawing.Size(300, 54)
         Me.lblClockUTC.TabIndex = 2
         Me.lblClockUTC.Text = "lblClockUTC"
         Me.lblClockUTC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -199,10 +199,10 @@ Partial Class swlog
         '
         Me.lblClockWorld.Font = New System.Drawing.Font("Tahoma", 32.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblClockWorld.ForeColor = System.Drawing.Color.Orange
-        Me.lblClockWorld.Location = New System.Drawing.Point(19, 53)
+        Me.lblClockWorld.Location = New System.Drawing.Point(19, 50)
         Me.lblClockWorld.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblClockWorld.Name = "lblClockWorld"
-        Me.lblClockWorld.Size = New System.Drawing.Size(300, 47)
+        Me.lblClockWorld.Size = New System.Drawing.Size(300, 54)
         Me.lblClockWorld.TabIndex = 3
         Me.lblClockWorld.Text = "lblClockWorld"
         Me.lblClockWorld.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

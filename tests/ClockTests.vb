@@ -54,4 +54,45 @@ Public Class ClockTests
                    dx.butExitDX.PerformClick()
                End Sub)
     End Sub
+
+    ' Mono draws a label's text only when the label holds a whole line of its font.
+    <Fact>
+    Public Sub EveryScreenDrawsItsBigTimes()
+        Ui.Run(Sub()
+                   Dim launcher = Ui.Launcher()
+                   launcher.ButMegaClock.PerformClick()
+                   Dim mc = MyProject.Forms.formZenriliaClock
+                   Ui.CallPrivate(mc, "MainMC")
+                   launcher.ButDxers.PerformClick()
+                   Dim dx = MyProject.Forms.formZenriliaDxer
+                   Ui.CallPrivate(dx, "TimerDX_Tick", dx, EventArgs.Empty)
+                   launcher.ButCountDown.PerformClick()
+                   Dim cd = MyProject.Forms.CountDown
+                   cd.NUDsecs.Value = 5
+                   Dim swl = SwlLogTests.OpenSwl()
+                   Ui.CallPrivate(swl, "timMain_Tick", swl, EventArgs.Empty)
+                   IO.File.Delete(StationLogTests.HamLog)
+                   Dim log = StationLogTests.OpenLog()
+                   log.ButLogID.PerformClick()
+                   Ui.CallPrivate(log, "TimerRemain_Tick", log, EventArgs.Empty)
+                   Dim labels As New List(Of Label) From {mc.lblmcLT, mc.lblmcUT, dx.labDXLocalTime, dx.labDxUtcTime, cd.labCDtime,
+                       swl.lblClockLocal, swl.lblClockUTC, swl.lblClockWorld, log.labLogTimeDue, log.labLogTimeLast, log.labLogTimeLeft}
+                   For i = 0 To 14
+                       labels.Add(CType(dx.Controls.Find("LabelTime" & i, True)(0), Label))
+                   Next
+                   For Each label In labels
+                       Using picture As New Bitmap(label.Width, label.Height)
+                           label.DrawToBitmap(picture, New Rectangle(Point.Empty, label.Size))
+                           Dim drawn = Enumerable.Range(0, picture.Width).Any(Function(x) Enumerable.Range(0, picture.Height).Any(
+                               Function(y) picture.GetPixel(x, y).ToArgb() = label.ForeColor.ToArgb()))
+                           Assert.True(drawn, label.Name & " (" & label.Text & ") draws no text")
+                       End Using
+                   Next
+                   log.Close()
+                   swl.Close()
+                   cd.butClose.PerformClick()
+                   dx.butExitDX.PerformClick()
+                   mc.butExit.PerformClick()
+               End Sub)
+    End Sub
 End Class

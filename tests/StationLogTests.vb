@@ -5,9 +5,9 @@ Imports RALLAVO.My
 ' installed where the program reads it, as the start command does.
 Public Class StationLogTests
     Private Shared ReadOnly Contacts As String = FileIO.SpecialDirectories.ProgramFiles & "\RALLAVO\LogClock\LookUpPast.txt"
-    Private Const HamLog As String = "C:\KB3SWWlogs\HAM_Station_ID_Log.txt"
+    Friend Const HamLog As String = "C:\KB3SWWlogs\HAM_Station_ID_Log.txt"
 
-    Private Shared Function OpenLog(Optional answerWelcome As Boolean = False) As FormLogClock
+    Friend Shared Function OpenLog(Optional answerWelcome As Boolean = False) As FormLogClock
         If Not File.Exists(Contacts) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LogClock", "LookUpPast.txt"), Contacts)
         MySettings.Default.Reset()
         If answerWelcome Then Ui.AnswerNextDialog(DialogResult.OK)

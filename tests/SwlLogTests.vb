@@ -10,7 +10,7 @@ Public Class SwlLogTests
         Return String.Join(vbTab, {freq, station, "City", "Country", band, mode, "45434", "12/1/2026", "1:00P", "1:30P", "13:00", "13:30", "12/1/2026", "7:00P", "7:30P", "19:00", "19:30"})
     End Function
 
-    Private Shared Function OpenSwl(ParamArray previousRows As String()) As swlog
+    Friend Shared Function OpenSwl(ParamArray previousRows As String()) As swlog
         For Each open In Application.OpenForms.OfType(Of swlog)().ToList()
             open.Close()
         Next
