@@ -190,6 +190,7 @@ Public Class SwlLogTests
     Public Sub WorldClockShowsTheChosenZone()
         Ui.Run(Sub()
                    Dim swl = OpenSwl()
+                   Ui.CallPrivate(swl, "timMain_Tick", swl, EventArgs.Empty)
                    Dim utc = Date.UtcNow
                    swl.cbxClockWorld.SelectedItem = "Date Line (UTC -12:00 Hrs)"
                    Assert.Equal(utc.AddHours(-12).ToLongDateString(), swl.lblDateWorld.Text)

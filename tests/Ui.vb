@@ -34,6 +34,10 @@ Public Module Ui
         Dim call1 = host.BeginInvoke(Sub()
                                          Try
                                              action()
+                                             ' libgdiplus is not thread-safe: closed forms' fonts are freed here, while the UI
+                                             ' thread waits, and not on the finalizer thread while it draws.
+                                             GC.Collect()
+                                             GC.WaitForPendingFinalizers()
                                          Catch ex As Exception
                                              failure = ex
                                          End Try
