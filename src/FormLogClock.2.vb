@@ -534,9 +534,8 @@ Partial Public Class FormLogClock
                     Next
                 Catch ex As Exception
 
-                    ' A line that fails to parse clears any match found so far. The loop then
-                    ' carries on with the next line.
-                    backtoform = ""
+                    ' A line that fails to parse is skipped; a match found so far is kept. The
+                    ' loop then carries on with the next line.
 
                 End Try
             End While

@@ -21,10 +21,9 @@ Partial Public Class FormLogClock
         Try
             Dim objStream As Stream
             objStream = ofd.OpenFile()
-            Dim srLog As StreamReader
-            ' Encoding.Default is the system code page, so the log must be written in that same
-            ' encoding to read back correctly.
-            srLog = New StreamReader(objStream, System.Text.Encoding.Default)
+            ' The log is read as UTF-8, the encoding its StreamWriter writes. Using closes the file
+            ' also when a bad line ends loading.
+            Using srLog As New StreamReader(objStream, System.Text.Encoding.UTF8)
             srLog.BaseStream.Seek(0, SeekOrigin.Begin)
             Dim strItems() As String
 
@@ -97,6 +96,7 @@ Partial Public Class FormLogClock
                 lblStatNumIDs.Text = logcountstat.ToString
             End While
             srLog.Close()
+            End Using
 
             ' An empty file returns from the whole method here. No sound, no message and none of
             ' the state below is set.
@@ -121,12 +121,16 @@ Partial Public Class FormLogClock
             MsgBox(csname & " Previous Log" & vbNewLine &
                     "Successfully Loaded", MsgBoxStyle.OkOnly, "Welcome Back")
         Catch ex As Exception
-            ' Any failure while opening, reading or converting a line ends up here.
+            ' Any failure while opening, reading or converting a line ends up here. The rows read
+            ' so far are dropped, and saves append to the file, so the lines not loaded are kept.
             MessageBox.Show(ex.Message.ToString, "Info")
+            lvLog.Items.Clear()
+            logcountstat = 0
+            lblStatNumIDs.Text = logcountstat.ToString
+            blnPreviousLog = False
         End Try
 
-        ' This block runs after the Try even when an exception stopped loading, as long as at
-        ' least one row was read before the failure.
+        ' This block runs only when at least one row was read and loading did not fail.
         If logcountstat > 0 Then
             blnLogId = False
             blnPreviousLog = True

@@ -519,33 +519,44 @@ Partial Public Class FormLogClock
 
 
         Dim posY As Integer = 0
+        Dim printFont As New Font("Times New Roman", 10)
 
         ' The operator line is drawn at y 50, the header at y 70, and rows from y 120 at 20 units
         ' apart.
         posY = 50
-        e.Graphics.DrawString("Operator: " & csname, New Font("Times New Roman", 10), Brushes.Black, 20, posY)
+        e.Graphics.DrawString("Operator: " & csname, printFont, Brushes.Black, 20, posY)
         posY += 20
         ' Column titles are spaced by hand to sit over the row x positions below.
-        e.Graphics.DrawString("Local Date     Local 12             Local 24     UTC Date     UTC 12           UTC 24      Frequency     Mode    Band   Contact", New Font("Times New Roman", 10), Brushes.Black, 20, posY)
+        e.Graphics.DrawString("Local Date     Local 12             Local 24     UTC Date     UTC 12           UTC 24      Frequency     Mode    Band   Contact", printFont, Brushes.Black, 20, posY)
         posY += 50
 
         Dim item As ListViewItem
 
-        For Each item In lvLog.Items
-            e.Graphics.DrawString(item.Text, New Font("Times New Roman", 10), Brushes.Black, 20, posY)
+        ' Rows printed on earlier pages are skipped; a row that would pass the bottom margin goes
+        ' on the next page.
+        For intRow As Integer = intPrintRow To lvLog.Items.Count - 1
+            item = lvLog.Items(intRow)
+            If posY + 20 > e.MarginBounds.Bottom Then
+                intPrintRow = intRow
+                e.HasMorePages = True
+                Exit For
+            End If
+            e.Graphics.DrawString(item.Text, printFont, Brushes.Black, 20, posY)
             ' These x offsets line up under the titles in the header string, so change both
             ' together.
-            e.Graphics.DrawString(item.SubItems(1).Text, New Font("Times New Roman", 10), Brushes.Black, 100, posY)
-            e.Graphics.DrawString(item.SubItems(2).Text, New Font("Times New Roman", 10), Brushes.Black, 200, posY)
-            e.Graphics.DrawString(item.SubItems(3).Text, New Font("Times New Roman", 10), Brushes.Black, 270, posY)
-            e.Graphics.DrawString(item.SubItems(4).Text, New Font("Times New Roman", 10), Brushes.Black, 340, posY)
-            e.Graphics.DrawString(item.SubItems(5).Text, New Font("Times New Roman", 10), Brushes.Black, 430, posY)
-            e.Graphics.DrawString(item.SubItems(6).Text, New Font("Times New Roman", 10), Brushes.Black, 500, posY)
-            e.Graphics.DrawString(item.SubItems(7).Text, New Font("Times New Roman", 10), Brushes.Black, 580, posY)
-            e.Graphics.DrawString(item.SubItems(8).Text, New Font("Times New Roman", 10), Brushes.Black, 630, posY)
-            e.Graphics.DrawString(item.SubItems(9).Text, New Font("Times New Roman", 10), Brushes.Black, 670, posY)
+            e.Graphics.DrawString(item.SubItems(1).Text, printFont, Brushes.Black, 100, posY)
+            e.Graphics.DrawString(item.SubItems(2).Text, printFont, Brushes.Black, 200, posY)
+            e.Graphics.DrawString(item.SubItems(3).Text, printFont, Brushes.Black, 270, posY)
+            e.Graphics.DrawString(item.SubItems(4).Text, printFont, Brushes.Black, 340, posY)
+            e.Graphics.DrawString(item.SubItems(5).Text, printFont, Brushes.Black, 430, posY)
+            e.Graphics.DrawString(item.SubItems(6).Text, printFont, Brushes.Black, 500, posY)
+            e.Graphics.DrawString(item.SubItems(7).Text, printFont, Brushes.Black, 580, posY)
+            e.Graphics.DrawString(item.SubItems(8).Text, printFont, Brushes.Black, 630, posY)
+            e.Graphics.DrawString(item.SubItems(9).Text, printFont, Brushes.Black, 670, posY)
             posY += 20
         Next
+        If Not e.HasMorePages Then intPrintRow = 0
+        printFont.Dispose()
     End Sub
 
 
@@ -613,11 +624,11 @@ Partial Public Class FormLogClock
 
         If e.KeyCode = Keys.Enter Then
 
-            ' dbiFreq takes the raw text before the empty check and formatting. With Option Strict
-            ' Off, the band comparisons below convert that text to a number.
-            dbiFreq = tbxFreq.Text
+            ' Empty or non-numeric text is ignored, so dbiFreq keeps the last frequency. With Option
+            ' Strict Off, the band comparisons below convert dbiFreq, the raw text, to a number.
+            If Not IsNumeric(tbxFreq.Text) Then Exit Sub
 
-            If tbxFreq.Text = "" Then Exit Sub
+            dbiFreq = tbxFreq.Text
 
             ' fix freq to three decimal places and remove the thousands separator
 

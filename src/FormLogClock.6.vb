@@ -21,8 +21,9 @@ Partial Public Class FormLogClock
 
         ' These bands compare the label text, not a time, character by character: "9:59" > "2:00"
         ' because '9' > '2'. The bands and the exact matches below depend on the "m:ss" format
-        ' built above.
-        If labLogTimeLeft.Text > "2:00" Then
+        ' built above; a text with two minute digits, such as "10:00", is longer and goes in the
+        ' first band.
+        If labLogTimeLeft.Text.Length > 4 Or labLogTimeLeft.Text > "2:00" Then
 
             ' While TimerBotLab runs, this cycle leaves its status text alone. Otherwise the
             ' message shows for ticks 1 to 4, is blanked on tick 5, and the count restarts.

@@ -42,6 +42,7 @@ Partial Public Class FormLogClock
     Dim BotLabTxt As String
     Dim blnClearHit As Boolean = False
     Dim logcountstat As Integer
+    Dim intPrintRow As Integer 'first log row of the page being printed
     Dim countrunon As Integer = 0
 
     Dim strFreqLen As String

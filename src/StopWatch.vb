@@ -178,7 +178,7 @@ Public Class StopWatch
             blnStop = False
             labStopWatch.ForeColor = Color.Lime
             labStopWatch.Text = "00:00:00.00"
-            y = 0
+            Stopwatch.Reset()
             z = 0
             If Not blnStop And Not blnSplit Then
                 grpPrint.Visible = False
@@ -235,7 +235,6 @@ Public Class StopWatch
             lblLastTime.Text = ""
             blnSplit = False
             y = 0
-            z = 0
             If Not blnStop And Not blnSplit Then
                 grpPrint.Visible = False
             End If
@@ -315,6 +314,7 @@ Public Class StopWatch
             lsvwSplitCop.Items.Clear()
             labStopWatch.ForeColor = Color.Lime
             labStopWatch.Text = "00:00:00.00"
+            Stopwatch.Reset()
             lblLastTime.ForeColor = Color.Yellow
             lblLastTime.Visible = False
             y = 0
@@ -367,14 +367,15 @@ Public Class StopWatch
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim liney As Integer = 0
+        Dim printFont As New Font("Times New Roman", 10)
 
         liney = 50
-        e.Graphics.DrawString("Stop Count - Times", New Font("Times New Roman", 10), Brushes.Black, 40, liney)
+        e.Graphics.DrawString("Stop Count - Times", printFont, Brushes.Black, 40, liney)
         liney = liney + 50
 
         For Each s As ListViewItem In lsvwStop.Items
-            e.Graphics.DrawString(s.Text, New Font("Times New Roman", 10), Brushes.Black, 40, liney)
-            e.Graphics.DrawString(s.SubItems.Item(1).Text, New Font("Times New Roman", 10), Brushes.Black, 120, liney)
+            e.Graphics.DrawString(s.Text, printFont, Brushes.Black, 40, liney)
+            e.Graphics.DrawString(s.SubItems.Item(1).Text, printFont, Brushes.Black, 120, liney)
             liney = liney + 20
         Next
 
@@ -382,15 +383,16 @@ Public Class StopWatch
             ' The split column restarts at the top at x 240, so it prints beside the stop column
             ' rather than below it.
             liney = 50
-            e.Graphics.DrawString("Split Count - Times", New Font("Times New Roman", 10), Brushes.Black, 240, liney)
+            e.Graphics.DrawString("Split Count - Times", printFont, Brushes.Black, 240, liney)
 
             liney = liney + 50
             For Each s As ListViewItem In lsvwSplit.Items
-                e.Graphics.DrawString(s.Text, New Font("Times New Roman", 10), Brushes.Black, 240, liney)
-                e.Graphics.DrawString(s.SubItems.Item(1).Text, New Font("Times New Roman", 10), Brushes.Black, 280, liney)
+                e.Graphics.DrawString(s.Text, printFont, Brushes.Black, 240, liney)
+                e.Graphics.DrawString(s.SubItems.Item(1).Text, printFont, Brushes.Black, 280, liney)
                 liney = liney + 20
             Next
         End If
+        printFont.Dispose()
 
     End Sub
 End Class

@@ -94,7 +94,7 @@ Partial Public Class swlog
 
         Try
             Dim sPath3 As String = strSWLlogPath
-            Dim swSWL As New StreamWriter(sPath3, True)
+            Using swSWL As New StreamWriter(sPath3, True)
             For Each lvSWL As ListViewItem In lvLogswl.Items
                 ' One line per row: the item text plus SubItems 1 to 16, tab-separated. This is
                 ' the 17-field layout the loader splits on, and every row must have 16 subitems.
@@ -108,15 +108,17 @@ Partial Public Class swlog
                                 & vbTab & lvSWL.SubItems(15).Text & vbTab & lvSWL.SubItems(16).Text)
             Next
             swSWL.Close()
+            End Using
             lvLogswl.EnsureVisible(lvLogswl.Items.Count - 1)
+            butSaveSWL.Enabled = False
         Catch ex As Exception
+            ' A failed save leaves the button on, so the log can be saved again.
             MessageBox.Show(ex.Message.ToString, "Info")
         End Try
 
         intStartCount = lvLogswl.Items.Count
         ' From here on, later saves take the delete-and-rewrite path.
         blnSWLpast = True
-        butSaveSWL.Enabled = False
 
     End Sub
 
@@ -143,8 +145,9 @@ Partial Public Class swlog
         Try
             Dim fstreamSWL As Stream = ofd2.OpenFile
 
-            ' Encoding.Default reads with the system's ANSI code page.
-            Dim srSWL As New StreamReader(fstreamSWL, System.Text.Encoding.Default)
+            ' Read as UTF-8, the encoding the log's StreamWriters write. Using closes the file also
+            ' when a bad line stops the load.
+            Using srSWL As New StreamReader(fstreamSWL, System.Text.Encoding.UTF8)
             srSWL.BaseStream.Seek(0, SeekOrigin.Begin)
             lvLogswl.Items.Clear()
 
@@ -203,6 +206,7 @@ Partial Public Class swlog
             End While
 
             srSWL.Close()
+            End Using
 
             ' An empty file leaves the count at 0 and returns inside the Try, which skips the flag
             ' set at the end, so blnSWLpast stays False and the next save appends to the existing
@@ -264,10 +268,13 @@ Partial Public Class swlog
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Info")
+            ' After a load error the rows read so far are dropped and blnSWLpast stays False, so
+            ' saves append to the file and the lines not loaded are kept.
+            lvLogswl.Items.Clear()
+            intLogCount = 0
+            Exit Sub
         End Try
 
-        ' This is also reached after a caught load error, so blnSWLpast becomes True and later
-        ' saves rewrite the file from only the rows loaded so far.
         butPreview.Enabled = True
         butPrint.Enabled = True
         blnSWLpast = True
@@ -298,7 +305,7 @@ Partial Public Class swlog
         Try
             Dim sPath3 As String = strSWLlogPath
 
-            Dim swSWL As New StreamWriter(sPath3, True)
+            Using swSWL As New StreamWriter(sPath3, True)
             For Each lvSWL As ListViewItem In lvLogswl.Items
                 swSWL.WriteLine(lvSWL.Text & vbTab & lvSWL.SubItems(1).Text & vbTab & lvSWL.SubItems(2).Text _
                                 & vbTab & lvSWL.SubItems(3).Text & vbTab & lvSWL.SubItems(4).Text _
@@ -310,6 +317,8 @@ Partial Public Class swlog
                                 & vbTab & lvSWL.SubItems(15).Text & vbTab & lvSWL.SubItems(16).Text)
             Next
             swSWL.Close()
+            End Using
+            butSaveSWL.Enabled = False
             ' An empty list resets the count to 0.
             If lvLogswl.Items.Count = 0 Then
                 intLogCount = 0
@@ -319,13 +328,14 @@ Partial Public Class swlog
             End If
 
         Catch ex As Exception
+            ' The old file is gone: the button stays on, so the log can be saved again.
             MessageBox.Show(ex.Message.ToString, "Info")
+            butSaveSWL.Enabled = True
 
         End Try
 
         intStartCount = lvLogswl.Items.Count
         blnSWLpast = True
-        butSaveSWL.Enabled = False
 
     End Sub
 

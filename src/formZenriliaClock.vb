@@ -73,6 +73,7 @@ Public Class formZenriliaClock
         MainMC()
     End Sub
     Private Sub MainMC()
+        Static blnRecalled As Boolean
 
         ' Local and UTC are read back to back so both panels show the same instant within a tick.
         dateLocalNow2 = DateTime.Now
@@ -81,8 +82,12 @@ Public Class formZenriliaClock
         ' Recomputed on every refresh, so the STANDARD/DAYLIGHT heading follows a DST change
         ' without a restart.
         dls2 = ctz2.IsDaylightSavingTime(Now)
-        If dateLocalNow2.ToLongTimeString = "2:00 AM" Then
+        ' GetZone runs MainMC once more from the top; the flag stops that inner call from calling
+        ' GetZone again in the same second.
+        If dateLocalNow2.ToLongTimeString = "2:00:00 AM" And Not blnRecalled Then
+            blnRecalled = True
             GetZone()
+            blnRecalled = False
         End If
         Select Case strmcTZ
             Case "Eastern"
@@ -189,10 +194,12 @@ Public Class formZenriliaClock
     Private Sub tmrAll_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrAll.Tick
 
         ' This reads the time stored by the previous MainMC call, about one tick old, because
-        ' MainMC refreshes it only afterwards. The chime therefore sounds on the tick after a
-        ' refresh that landed exactly on minute 00, second 00.
-        tophour = dateLocalNow2.ToString("mm:ss")
-        If tophour = "00:00" Then CheckMinutes()
+        ' MainMC refreshes it only afterwards. The chime therefore sounds on the tick after the
+        ' first refresh in minute 00, whichever second that refresh landed on; zerominutes holds
+        ' the minutes of the refresh before it.
+        tophour = dateLocalNow2.ToString("mm")
+        If tophour = "00" And zerominutes <> "00" Then CheckMinutes()
+        zerominutes = tophour
         MainMC()
     End Sub
 

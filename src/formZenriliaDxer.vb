@@ -981,8 +981,8 @@ Public Class formZenriliaDxer
 
     Private Sub Iran()
         ZoneStr = "Iran"
-        OffSetInt = 180
-        OffSetStr = "UTC +3:00 Hrs."
+        OffSetInt = 210
+        OffSetStr = "UTC +3:30 Hrs."
     End Sub
 
     Private Sub Jerusalem()

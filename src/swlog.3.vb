@@ -286,7 +286,7 @@ Partial Public Class swlog
         oldFreq = swlFreq
         cbxFreq.Enabled = True
         cbxFreq.Text = ""
-        ' Seeded with 30 kHz, the lowest value cbxFreq_Leave accepts.
+        ' Seeded with 30 kHz, the lowest value cbxFreq_Leave accepts in the box.
         swlFreq = "30"
         StartEndCancel()
         cbxFreq.Select()
@@ -334,15 +334,17 @@ Partial Public Class swlog
     End Sub
     Private Sub cbxFreq_SelectedValueChanged(sender As Object, e As EventArgs) Handles cbxFreq.SelectedValueChanged
         lvLogswl.HideSelection = True
+        ' Rebuilding the list leaves no item selected; the typed frequency stays in swlFreq.
+        If cbxFreq.SelectedItem Is Nothing Then Exit Sub
         swlFreq = cbxFreq.SelectedItem.ToString
         ShowBandCmb()
         ShowModeCmb()
     End Sub
     Private Sub cbxFreq_Leave(sender As Object, e As EventArgs) Handles cbxFreq.Leave
-        ' Tests swlFreq, not the box text. Val reads the leading number with "." as the decimal
-        ' separator and gives 0 for an empty string. So "7100.5" passes while "" and "25" fail;
-        ' both limits, 30 and 30000 kHz, are accepted.
-        If swlFreq = "" Or Val(swlFreq) < 30 Or Val(swlFreq) > 30000 Then
+        ' Tests the box text, which FreqSet stores. Val reads the leading number with "." as the
+        ' decimal separator and gives 0 for an empty string. So "7100.5" passes while "" and "25"
+        ' fail; both limits, 30 and 30000 kHz, are accepted.
+        If cbxFreq.Text = "" Or Val(cbxFreq.Text) < 30 Or Val(cbxFreq.Text) > 30000 Then
             ' A rejected frequency disables all three entry buttons, returns focus to the box and
             ' resets it to 30.
             butEntryStart.Enabled = False

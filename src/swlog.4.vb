@@ -148,6 +148,11 @@ Partial Public Class swlog
         strUDate = utcNow4.ToShortDateString
         strU12Start = utcNow4.ToString("h:mmt")
         strU24Start = utcNow4.ToString("HH:mm")
+        ' The last entry's end times are cleared, so a toggle while logging shows no end time.
+        strL12End = ""
+        strL24End = ""
+        strU12End = ""
+        strU24End = ""
 
         LogInfo(0) = swlFreq
         LogInfo(1) = swlStation
@@ -427,91 +432,120 @@ Partial Public Class swlog
 
     ''' <summary>
     ''' Layout: the current local time is at y 30, headers at 50, the first row at 100, then 20
-    ''' units per row. With 10 entries the last row is at y 280. Every entry is drawn on this one
-    ''' page.
+    ''' units per row. With 10 entries the last row is at y 280. Rows past the bottom margin go on
+    ''' the next page.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
 
         Dim intY As Integer = 0
+        Dim printFont As New Font("Times New Roman", 10)
         intY = 30
-        e.Graphics.DrawString(LocalNow4, New Font("Times New Roman", 10), Brushes.Black, 20, intY)
+        e.Graphics.DrawString(LocalNow4, printFont, Brushes.Black, 20, intY)
         ' Each branch prints the date, start and end subitems that match the current 12/24 and
         ' local/UTC setting. Freq through SINPO (0 to 6) are the same in all four.
         If bln12OnSWL = True And blnLocalOnSWL = True Then
             intY = 50
             ' Header spacing is tuned by hand to the x positions 20, 90, 180, 280, 380, 440, 490,
             ' 550, 630 and 710 used below.
-            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     Local Date      Start              End", New Font("Times New Roman", 10), Brushes.Black, 20, intY)
+            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     Local Date      Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For Each swLogEntry As ListViewItem In lvLogswl.Items
-                e.Graphics.DrawString(swLogEntry.Text, New Font("Times New Roman", 10), Brushes.Black, 20, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, New Font("Times New Roman", 10), Brushes.Black, 90, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, New Font("Times New Roman", 10), Brushes.Black, 180, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, New Font("Times New Roman", 10), Brushes.Black, 280, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, New Font("Times New Roman", 10), Brushes.Black, 380, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, New Font("Times New Roman", 10), Brushes.Black, 440, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, New Font("Times New Roman", 10), Brushes.Black, 490, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(7).Text, New Font("Times New Roman", 10), Brushes.Black, 550, intY)
+            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+                Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
+                If intY + 20 > e.MarginBounds.Bottom Then
+                    intPrintRow = intRow
+                    e.HasMorePages = True
+                    Exit For
+                End If
+                e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, printFont, Brushes.Black, 280, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, printFont, Brushes.Black, 380, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, printFont, Brushes.Black, 440, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, printFont, Brushes.Black, 490, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(7).Text, printFont, Brushes.Black, 550, intY)
                 ' Local 12h uses slots 8 and 9.
-                e.Graphics.DrawString(swLogEntry.SubItems(8).Text, New Font("Times New Roman", 10), Brushes.Black, 630, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(9).Text, New Font("Times New Roman", 10), Brushes.Black, 710, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(8).Text, printFont, Brushes.Black, 630, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(9).Text, printFont, Brushes.Black, 710, intY)
                 intY = intY + 20
             Next
         ElseIf bln12OnSWL = False And blnLocalOnSWL = True Then
             intY = 50
-            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     Local Date      Start              End", New Font("Times New Roman", 10), Brushes.Black, 20, intY)
+            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     Local Date      Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For Each swLogEntry As ListViewItem In lvLogswl.Items
-                e.Graphics.DrawString(swLogEntry.Text, New Font("Times New Roman", 10), Brushes.Black, 20, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, New Font("Times New Roman", 10), Brushes.Black, 90, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, New Font("Times New Roman", 10), Brushes.Black, 180, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, New Font("Times New Roman", 10), Brushes.Black, 280, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, New Font("Times New Roman", 10), Brushes.Black, 380, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, New Font("Times New Roman", 10), Brushes.Black, 440, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, New Font("Times New Roman", 10), Brushes.Black, 490, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(7).Text, New Font("Times New Roman", 10), Brushes.Black, 550, intY)
+            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+                Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
+                If intY + 20 > e.MarginBounds.Bottom Then
+                    intPrintRow = intRow
+                    e.HasMorePages = True
+                    Exit For
+                End If
+                e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, printFont, Brushes.Black, 280, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, printFont, Brushes.Black, 380, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, printFont, Brushes.Black, 440, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, printFont, Brushes.Black, 490, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(7).Text, printFont, Brushes.Black, 550, intY)
                 ' Local 24h uses slots 10 and 11.
-                e.Graphics.DrawString(swLogEntry.SubItems(10).Text, New Font("Times New Roman", 10), Brushes.Black, 630, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(11).Text, New Font("Times New Roman", 10), Brushes.Black, 710, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(10).Text, printFont, Brushes.Black, 630, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(11).Text, printFont, Brushes.Black, 710, intY)
                 intY = intY + 20
             Next
         ElseIf bln12OnSWL = True And blnLocalOnSWL = False Then
             intY = 50
-            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     UTC Date        Start              End", New Font("Times New Roman", 10), Brushes.Black, 20, intY)
+            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     UTC Date        Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For Each swLogEntry As ListViewItem In lvLogswl.Items
-                e.Graphics.DrawString(swLogEntry.Text, New Font("Times New Roman", 10), Brushes.Black, 20, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, New Font("Times New Roman", 10), Brushes.Black, 90, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, New Font("Times New Roman", 10), Brushes.Black, 180, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, New Font("Times New Roman", 10), Brushes.Black, 280, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, New Font("Times New Roman", 10), Brushes.Black, 380, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, New Font("Times New Roman", 10), Brushes.Black, 440, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, New Font("Times New Roman", 10), Brushes.Black, 490, intY)
+            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+                Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
+                If intY + 20 > e.MarginBounds.Bottom Then
+                    intPrintRow = intRow
+                    e.HasMorePages = True
+                    Exit For
+                End If
+                e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, printFont, Brushes.Black, 280, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, printFont, Brushes.Black, 380, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, printFont, Brushes.Black, 440, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, printFont, Brushes.Black, 490, intY)
                 ' UTC uses date slot 12, and 12h uses slots 13 and 14.
-                e.Graphics.DrawString(swLogEntry.SubItems(12).Text, New Font("Times New Roman", 10), Brushes.Black, 550, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(13).Text, New Font("Times New Roman", 10), Brushes.Black, 630, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(14).Text, New Font("Times New Roman", 10), Brushes.Black, 710, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(12).Text, printFont, Brushes.Black, 550, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(13).Text, printFont, Brushes.Black, 630, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(14).Text, printFont, Brushes.Black, 710, intY)
                 intY = intY + 20
             Next
         Else
             intY = 50
-            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     UTC Date        Start              End", New Font("Times New Roman", 10), Brushes.Black, 20, intY)
+            e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     UTC Date        Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For Each swLogEntry As ListViewItem In lvLogswl.Items
-                e.Graphics.DrawString(swLogEntry.Text, New Font("Times New Roman", 10), Brushes.Black, 20, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, New Font("Times New Roman", 10), Brushes.Black, 90, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, New Font("Times New Roman", 10), Brushes.Black, 180, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, New Font("Times New Roman", 10), Brushes.Black, 280, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, New Font("Times New Roman", 10), Brushes.Black, 380, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, New Font("Times New Roman", 10), Brushes.Black, 440, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, New Font("Times New Roman", 10), Brushes.Black, 490, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(12).Text, New Font("Times New Roman", 10), Brushes.Black, 550, intY)
+            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+                Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
+                If intY + 20 > e.MarginBounds.Bottom Then
+                    intPrintRow = intRow
+                    e.HasMorePages = True
+                    Exit For
+                End If
+                e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(3).Text, printFont, Brushes.Black, 280, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(4).Text, printFont, Brushes.Black, 380, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(5).Text, printFont, Brushes.Black, 440, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(6).Text, printFont, Brushes.Black, 490, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(12).Text, printFont, Brushes.Black, 550, intY)
                 ' UTC 24h uses slots 15 and 16.
-                e.Graphics.DrawString(swLogEntry.SubItems(15).Text, New Font("Times New Roman", 10), Brushes.Black, 630, intY)
-                e.Graphics.DrawString(swLogEntry.SubItems(16).Text, New Font("Times New Roman", 10), Brushes.Black, 710, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(15).Text, printFont, Brushes.Black, 630, intY)
+                e.Graphics.DrawString(swLogEntry.SubItems(16).Text, printFont, Brushes.Black, 710, intY)
                 intY = intY + 20
             Next
         End If
+        ' Rows printed on earlier pages are skipped; a row that would pass the bottom margin goes
+        ' on the next page, under the same headers.
+        If Not e.HasMorePages Then intPrintRow = 0
+        printFont.Dispose()
 
     End Sub
 

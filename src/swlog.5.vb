@@ -19,8 +19,9 @@ Partial Public Class swlog
         utcNow4 = Date.UtcNow
 
         ' This compares text, not a Date value, so it matches only when the current culture's long
-        ' time string is exactly "2:00 AM".
-        If LocalNow4.ToLongTimeString = "2:00 AM" Then
+        ' time string is exactly "2:00:00 AM". The daylight state is read again for the new names.
+        If LocalNow4.ToLongTimeString = "2:00:00 AM" Then
+            dls4 = ctz4.IsDaylightSavingTime(LocalNow4)
             SetStandDayZone()
         End If
 
@@ -127,9 +128,9 @@ Partial Public Class swlog
 
         If blnRunning = True Then
             ' strRunTime must hold a local time, since it is subtracted from Date.Now.
-            ' TimeSpan.Hours drops whole days, so a session of 25 h 30 min reads 01:30:00.
+            ' The hours count whole days too, so a session of 25 h 30 min reads 25:30:00.
             SWLdifference = LocalNow4 - strRunTime
-            lblInfoTimer.Text = SWLdifference.Hours.ToString("00") & ":" & SWLdifference.Minutes.ToString("00") & ":" & SWLdifference.Seconds.ToString("00")
+            lblInfoTimer.Text = Int(SWLdifference.TotalHours).ToString("00") & ":" & SWLdifference.Minutes.ToString("00") & ":" & SWLdifference.Seconds.ToString("00")
         End If
 
     End Sub

@@ -436,7 +436,7 @@ Partial Public Class swlog
             Dim fName As String = saveFD.FileName
             ' True opens the file for appending, so existing lines stay and the entries are
             ' written after them.
-            Dim file As New System.IO.StreamWriter(fName, True)
+            Using file As New System.IO.StreamWriter(fName, True)
             For Each it As ListViewItem In lvLogswl.Items
                 ' Writes one line per entry with 17 tab-separated columns, subitems 0 to 16, where
                 ' Text is subitem 0. An entry with fewer subitems throws and lands in the Catch
@@ -450,14 +450,15 @@ Partial Public Class swlog
                         it.SubItems(15).Text & vbTab & it.SubItems(16).Text)
             Next
             file.Close()
+            End Using
             lvLogswl.EnsureVisible(lvLogswl.Items.Count - 1)
             MsgBox("Log Successfully Saved", MsgBoxStyle.OkOnly, "Success")
         Catch ex As Exception
+            ' The save button stays as the log's rewrite left it: on if that failed.
             MessageBox.Show(ex.Message.ToString, "Info")
         End Try
-        ' These three lines run whether or not the write succeeded.
+        ' These two lines run whether or not the write succeeded.
         blnSWLpast = True  'only do this once / initial start
-        butSaveSWL.Enabled = False
         grpEdit.Visible = False
     End Sub
 
@@ -468,9 +469,10 @@ Partial Public Class swlog
     End Sub
 
     Private Sub tbxEditFreq_Leave(sender As Object, e As EventArgs) Handles tbxEditFreq.Leave
+        ' Leaving after a click without typing puts back the frequency the click cleared.
+        If tbxEditFreq.Text = "" Then tbxEditFreq.Text = oldFreq
         swlFreq = tbxEditFreq.Text
-        ' Writes the box straight into the focused entry's frequency column. Leaving after a click
-        ' without typing stores an empty frequency, because the click cleared the box.
+        ' Writes the box straight into the focused entry's frequency column.
         lvLogswl.Items.Item(lvLogswl.FocusedItem.Index).SubItems(0).Text = swlFreq
         If Not cbxFreq.Items.Contains(swlFreq) Then EditAddFreq()
     End Sub

@@ -136,7 +136,7 @@ Partial Public Class swlog
     End Sub
 
     ''' <summary>
-    ''' Leave on country records the value and moves to band, but only Enter writes it to the row.
+    ''' Leave on country writes a changed value to the row, as Enter does, and moves to band.
     ''' </summary>
     Private Sub tbxEditCountry_Leave(sender As Object, e As EventArgs) Handles tbxEditCountry.Leave
         If tbxEditCountry.Text = "" Then
@@ -144,6 +144,7 @@ Partial Public Class swlog
         End If
         If tbxEditCountry.Text <> oldCountry Then
             swlCountry = tbxEditCountry.Text
+            lvLogswl.Items(lvLogswl.FocusedItem.Index).SubItems(3).Text = swlCountry
             cbxEditBand.Select()
         End If
     End Sub

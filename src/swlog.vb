@@ -41,8 +41,7 @@ Partial Public Class swlog
     Dim utcNow4 As DateTime = DateTime.UtcNow
     Dim ctz4 As TimeZone = TimeZone.CurrentTimeZone
     ''' <summary>
-    ''' dls4 is also fixed at creation, so it stays at its first value even if daylight saving
-    ''' starts or ends while the form is open.
+    ''' dls4 is also read at creation; the clock tick reads it again only at 2:00:00 AM.
     ''' </summary>
     Dim dls4 As Boolean = ctz4.IsDaylightSavingTime(DateAndTime.Now)
     ''' <summary>
@@ -116,6 +115,7 @@ Partial Public Class swlog
     Dim arrNumber() As String
     Dim truncNumber As String = ""
     Dim intStartCount As Integer = 0
+    Dim intPrintRow As Integer 'first log row of the page being printed
     Dim oldFreq As String = "30"
     Dim oldStation As String = ""
     Dim oldCity As String = ""

@@ -44,13 +44,13 @@ Public Class ClockTests
                    Dim utc = Date.UtcNow
                    Assert.Equal({"E. South America", "UTC -3:00 Hrs."}, {dx.LabelZone2.Text, dx.LabelUtcDiff2.Text})
                    Assert.Equal(utc.AddHours(-3).ToString("h:mm"), Date.Parse(dx.LabelTime2.Text).ToString("h:mm"))
-                   dx.cmbxZonePick.SelectedItem = "India"
+                   dx.cmbxZonePick.SelectedItem = "Iran"
                    dx.butChange.PerformClick()
                    dx.But1224.PerformClick()
                    Ui.CallPrivate(dx, "TimerDX_Tick", dx, EventArgs.Empty)
-                   Assert.Equal("UTC +5:30 Hrs.", dx.LabelUtcDiff2.Text)
-                   Assert.Equal(utc.AddMinutes(330).ToString("HH:mm"), dx.LabelTime2.Text.Substring(0, 5))
-                   Assert.Equal(utc.AddMinutes(330).ToLongDateString(), dx.LabelDate2.Text)
+                   Assert.Equal("UTC +3:30 Hrs.", dx.LabelUtcDiff2.Text)
+                   Assert.Equal(utc.AddMinutes(210).ToString("HH:mm"), dx.LabelTime2.Text.Substring(0, 5))
+                   Assert.Equal(utc.AddMinutes(210).ToLongDateString(), dx.LabelDate2.Text)
                    dx.butExitDX.PerformClick()
                End Sub)
     End Sub

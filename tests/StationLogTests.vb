@@ -80,6 +80,10 @@ Public Class StationLogTests
                                         Ui.SetPrivate(log, "dtrLogTimeDue", Date.Now.Add(left))
                                         Ui.CallPrivate(log, "TimerRemain_Tick", log, EventArgs.Empty)
                                     End Sub
+                       ' Two minute digits sort as text below "1:00"; they stay in the first band.
+                       tickAt(TimeSpan.FromSeconds(600.5))
+                       Assert.Equal("10:00", log.labLogTimeLeft.Text)
+                       Assert.Equal(Color.Lime, log.labLogTimeLeft.ForeColor)
                        tickAt(TimeSpan.FromSeconds(299.5))
                        Assert.Equal("4:59", log.labLogTimeLeft.Text)
                        Assert.Equal(Color.Lime, log.labLogTimeLeft.ForeColor)
@@ -187,7 +191,14 @@ Public Class StationLogTests
                        Ui.CallPrivate(log, "TimerLogButLock_Tick", log, EventArgs.Empty)
                        log.ButLogID.PerformClick()
                        Assert.Equal({"4000", "CW", "80"}, log.lvLog.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(6).Take(3).Select(Function(s) s.Text))
+                       ' Enter on text that is no number leaves the frequency as it was, also at close.
+                       For Each typed In {"abc", ""}
+                           log.tbxFreq.Text = typed
+                           Ui.CallPrivate(log, "tbxFreq_KeyDown", log.tbxFreq, New KeyEventArgs(Keys.Enter))
+                       Next
+                       Assert.True(log.rb80.Checked)
                    End Sub)
+        Ui.Run(Sub() Assert.Equal(4000.0, MySettings.Default.dbiFreq))
     End Sub
 
     <Fact>
@@ -220,6 +231,23 @@ Public Class StationLogTests
                        Assert.Empty(log.lvLog.Items)
                        Assert.Equal("0", log.lblStatNumIDs.Text)
                    End Sub)
+        ' A line that fails to parse after the match keeps the name and asks no look-up.
+        Dim before = File.ReadAllText(Contacts)
+        File.AppendAllText(Contacts, """N0BAD:unclosed quote" & vbNewLine)
+        Try
+            Ui.Run(Sub()
+                       File.Delete(HamLog)
+                       Dim log = OpenLog(answerWelcome:=True)
+                       Assert.Contains(Ui.Seen, Function(s) s.StartsWith("Error Loading Contacts"))
+                       MySettings.Default("strFccURL") = "http://127.0.0.1:9/?searchValue="
+                       log.tbxContact.Text = "QRZ"
+                       log.ButContactAdd.PerformClick()
+                       Assert.Equal("QRZ... Who is calling me?", log.lblLicName.Text)
+                       log.Close()
+                   End Sub)
+        Finally
+            File.WriteAllText(Contacts, before)
+        End Try
     End Sub
 
     <Fact>
@@ -265,10 +293,36 @@ Public Class StationLogTests
                End Sub)
     End Sub
     <Fact>
+    Public Sub ABadLineStopsTheLoadButTheLogKeepsAllItsLines()
+        WithNewLog(Sub(log) log.ButLogID.PerformClick())
+        Ui.Run(Sub()
+                   Dim good = File.ReadAllLines(HamLog).Single()
+                   File.WriteAllLines(HamLog, {good, "short line", good})
+                   MySettings.Default.Reset()
+                   MySettings.Default.blnPreviousLog = True
+                   Ui.AnswerNextDialog(DialogResult.OK)
+                   Ui.Launcher().ButStationLog.PerformClick()
+                   Application.DoEvents()
+                   Dim log = MyProject.Forms.FormLogClock
+                   Assert.Contains(Ui.Seen, Function(s) s.StartsWith("Info"))
+                   ' The file is closed again.
+                   File.Open(HamLog, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+                   log.ButLogID.PerformClick()
+                   log.Close()
+                   Assert.Equal(4, File.ReadAllLines(HamLog).Length)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintAndPreviewDrawTheLog()
         WithNewLog(Sub(log)
                        log.ButLogID.PerformClick()
                        Ui.PreviewPrintPreview(log.PrintDocument1, log.ButPrint, log.ButPreview)
+                       ' A long log goes on to a second page.
+                       For i = 1 To 59
+                           log.lvLog.Items.Add(CType(log.lvLog.Items(0).Clone(), ListViewItem))
+                       Next
+                       Assert.Equal(2, Ui.PagesPrinted(log.PrintDocument1))
                    End Sub)
     End Sub
 End Class

@@ -73,6 +73,12 @@ Public Class SwlLogTests
                    Assert.Contains("3950", swl.cbxFreq.Items.Cast(Of String)())
                    EnterFrequency(swl, "3950")
                    Assert.Single(swl.cbxFreq.Items.Cast(Of String)(), "3950")
+                   ' A frequency typed without Enter is checked when the box is left.
+                   swl.butEnterFreq.PerformClick()
+                   swl.cbxFreq.Text = "50000"
+                   Ui.AnswerNextDialog(DialogResult.OK)
+                   Ui.CallPrivate(swl, "cbxFreq_Leave", swl.cbxFreq, EventArgs.Empty)
+                   Assert.Equal("30", swl.cbxFreq.Text)
                    swl.Close()
                End Sub)
     End Sub
@@ -119,13 +125,20 @@ Public Class SwlLogTests
                    Ui.CallPrivate(swl, "lvLogswl_DoubleClick", swl.lvLogswl, EventArgs.Empty)
                    Assert.True(swl.grpEdit.Visible)
                    Assert.Equal("9650", swl.tbxEditFreq.Text)
+                   ' A click clears the box; leaving it empty keeps the frequency.
+                   Ui.CallPrivate(swl, "tbxEditFreq_Click", swl.tbxEditFreq, EventArgs.Empty)
+                   Ui.CallPrivate(swl, "tbxEditFreq_Leave", swl.tbxEditFreq, EventArgs.Empty)
+                   Assert.Equal("9650", swl.lvLogswl.Items(0).Text)
+                   Ui.CallPrivate(swl, "tbxEditCountry_Click", swl.tbxEditCountry, EventArgs.Empty)
+                   swl.tbxEditCountry.Text = "Ghana"
+                   Ui.CallPrivate(swl, "tbxEditCountry_Leave", swl.tbxEditCountry, EventArgs.Empty)
                    swl.tbxEditFreq.Text = "9655"
                    Ui.CallPrivate(swl, "tbxEditFreq_Leave", swl.tbxEditFreq, EventArgs.Empty)
                    Assert.Equal("9655", swl.lvLogswl.Items(0).Text)
                    Assert.Contains("9655", swl.cbxFreq.Items.Cast(Of String)())
                    Ui.AnswerNextDialog(DialogResult.OK)
                    swl.butEditSave.PerformClick()
-                   Assert.StartsWith("9655" & vbTab & "BBC", File.ReadAllLines(LogFile).Single())
+                   Assert.StartsWith(String.Join(vbTab, {"9655", "BBC", "City", "Ghana"}), File.ReadAllLines(LogFile).Single())
                    Assert.Equal("1", swl.lblCount.Text)
                    swl.Close()
                End Sub)
@@ -142,6 +155,19 @@ Public Class SwlLogTests
                    Assert.Equal("6010", swl.lvLogswl.Items.Cast(Of ListViewItem)().Single().Text)
                    Assert.Equal("1", swl.lblCount.Text)
                    Assert.StartsWith("6010" & vbTab, File.ReadAllLines(LogFile).Single())
+                   swl.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ABadLineStopsTheLoadButTheLogKeepsAllItsLines()
+        Ui.Run(Sub()
+                   Dim swl = OpenSwl(Row("6000", "A", "49M", "AM"), "short line", Row("6010", "B", "49M", "AM"))
+                   Assert.Contains(Ui.Seen, Function(s) s.StartsWith("Info"))
+                   File.Open(LogFile, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+                   LogStation(swl, "5000", "WWV")
+                   swl.butSaveSWL.PerformClick()
+                   Assert.Equal(4, File.ReadAllLines(LogFile).Length)
                    swl.Close()
                End Sub)
     End Sub
@@ -205,6 +231,11 @@ Public Class SwlLogTests
         Ui.Run(Sub()
                    Dim swl = OpenSwl(Row("9650", "BBC", "31M", "AM"))
                    Ui.PreviewPrintPreview(swl.PrintDocument2, swl.butPrint, swl.butPreview)
+                   ' A long log goes on to a second page.
+                   For i = 1 To 59
+                       swl.lvLogswl.Items.Add(CType(swl.lvLogswl.Items(0).Clone(), ListViewItem))
+                   Next
+                   Assert.Equal(2, Ui.PagesPrinted(swl.PrintDocument2))
                    swl.Close()
                End Sub)
     End Sub

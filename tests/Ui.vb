@@ -136,4 +136,11 @@ Public Module Ui
         preview.PerformClick()
         Assert.True(pages >= 3, "preview, print and preview draw the document")
     End Sub
+    ''' <summary>The pages that a document draws, counted without a printer.</summary>
+    Public Function PagesPrinted(document As Drawing.Printing.PrintDocument) As Integer
+        Dim controller As New Drawing.Printing.PreviewPrintController()
+        document.PrintController = controller
+        document.Print()
+        Return controller.GetPreviewPageInfo().Length
+    End Function
 End Module
