@@ -16,6 +16,7 @@ Public Class StopWatch
     ''' </summary>
     Dim y As Integer = 0
     Dim z As Integer = 0
+    Dim intPrintRow As Integer 'first row of the page being printed
     Dim stopelement As String()
     Dim splitelement As String()
     Private Stopwatch As New System.Diagnostics.Stopwatch
@@ -362,18 +363,20 @@ Public Class StopWatch
 
     ''' <summary>
     ''' Titles are drawn at y 50 and rows every 20 units from y 100, so three stop rows land at 100,
-    ''' 120 and 140. HasMorePages is never set, so everything goes on one page.
+    ''' 120 and 140. Rows past the bottom margin go on the next page, in both columns.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim liney As Integer = 0
         Dim printFont As New Font("Times New Roman", 10)
+        Dim lastRow As Integer = intPrintRow + (e.MarginBounds.Bottom - 100) \ 20 - 1
 
         liney = 50
         e.Graphics.DrawString("Stop Count - Times", printFont, Brushes.Black, 40, liney)
         liney = liney + 50
 
-        For Each s As ListViewItem In lsvwStop.Items
+        For intRow As Integer = intPrintRow To Math.Min(lastRow, lsvwStop.Items.Count - 1)
+            Dim s As ListViewItem = lsvwStop.Items(intRow)
             e.Graphics.DrawString(s.Text, printFont, Brushes.Black, 40, liney)
             e.Graphics.DrawString(s.SubItems.Item(1).Text, printFont, Brushes.Black, 120, liney)
             liney = liney + 20
@@ -386,12 +389,16 @@ Public Class StopWatch
             e.Graphics.DrawString("Split Count - Times", printFont, Brushes.Black, 240, liney)
 
             liney = liney + 50
-            For Each s As ListViewItem In lsvwSplit.Items
+            For intRow As Integer = intPrintRow To Math.Min(lastRow, lsvwSplit.Items.Count - 1)
+                Dim s As ListViewItem = lsvwSplit.Items(intRow)
                 e.Graphics.DrawString(s.Text, printFont, Brushes.Black, 240, liney)
                 e.Graphics.DrawString(s.SubItems.Item(1).Text, printFont, Brushes.Black, 280, liney)
                 liney = liney + 20
             Next
         End If
+        intPrintRow = lastRow + 1
+        e.HasMorePages = intPrintRow < lsvwStop.Items.Count Or intPrintRow < lsvwSplit.Items.Count
+        If Not e.HasMorePages Then intPrintRow = 0
         printFont.Dispose()
 
     End Sub

@@ -77,6 +77,11 @@ Public Class TimerTests
                    RunFor(sw, 20)
                    sw.butELstop.PerformClick()
                    Ui.PreviewPrintPreview(sw.PrintDocument1, sw.butPrint, sw.butPreview)
+                   ' A long list goes on to a second page.
+                   For i = 1 To 59
+                       sw.lsvwStop.Items.Add(CType(sw.lsvwStop.Items(0).Clone(), ListViewItem))
+                   Next
+                   Assert.Equal(2, Ui.PagesPrinted(sw.PrintDocument1))
                    Dim stopTime = sw.labStopWatch.Text
                    Ui.AnswerNextDialog(DialogResult.OK, saved)
                    sw.butStopSave.PerformClick()
