@@ -516,7 +516,8 @@ Partial Public Class FormLogClock
         lblStatNumIDs.Text = logcountstat.ToString
         ButTimerClr.Visible = False
         tbxBottomStatus.Text = csname & " ID JUSTED LOGGED!"
-        dbiFreq = tbxFreq.Text
+        ' A frequency box left empty logs the last frequency.
+        If IsNumeric(tbxFreq.Text) Then dbiFreq = tbxFreq.Text
         ButPrint.Enabled = True
         ButPreview.Enabled = True
 

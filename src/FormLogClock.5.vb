@@ -20,7 +20,8 @@ Partial Public Class FormLogClock
 
     Private Sub ButFreqAdd_Click(sender As Object, e As EventArgs) Handles ButFreqAdd.Click
         ' dbiFreq keeps the text as typed, before reformatting. The band tests below use this raw
-        ' value, not the formatted display text.
+        ' value, not the formatted display text. Empty or non-numeric text is ignored.
+        If Not IsNumeric(tbxFreq.Text) Then Exit Sub
         dbiFreq = tbxFreq.Text
 
         If tbxFreq.Text <> "" Then

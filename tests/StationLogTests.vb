@@ -191,12 +191,16 @@ Public Class StationLogTests
                        Ui.CallPrivate(log, "TimerLogButLock_Tick", log, EventArgs.Empty)
                        log.ButLogID.PerformClick()
                        Assert.Equal({"4000", "CW", "80"}, log.lvLog.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(6).Take(3).Select(Function(s) s.Text))
-                       ' Enter on text that is no number leaves the frequency as it was, also at close.
+                       ' Text that is no number leaves the frequency as it was, also in the log and at close.
                        For Each typed In {"abc", ""}
                            log.tbxFreq.Text = typed
                            Ui.CallPrivate(log, "tbxFreq_KeyDown", log.tbxFreq, New KeyEventArgs(Keys.Enter))
+                           log.ButFreqAdd.PerformClick()
                        Next
                        Assert.True(log.rb80.Checked)
+                       Ui.CallPrivate(log, "TimerLogButLock_Tick", log, EventArgs.Empty)
+                       log.ButLogID.PerformClick()
+                       Assert.Equal("4000", log.lvLog.Items(2).SubItems(6).Text)
                    End Sub)
         Ui.Run(Sub() Assert.Equal(4000.0, MySettings.Default.dbiFreq))
     End Sub
