@@ -286,7 +286,7 @@ Partial Public Class swlog
         oldFreq = swlFreq
         cbxFreq.Enabled = True
         cbxFreq.Text = ""
-        ' Seeded with 30 kHz, the lowest value cbxFreq_Leave accepts in the box.
+        ' Seeded with 30 kHz, the lowest frequency an entry accepts.
         swlFreq = "30"
         StartEndCancel()
         cbxFreq.Select()
