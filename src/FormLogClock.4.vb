@@ -532,15 +532,11 @@ Partial Public Class FormLogClock
 
         Dim item As ListViewItem
 
-        ' Rows printed on earlier pages are skipped; a row that would pass the bottom margin goes
-        ' on the next page.
-        For intRow As Integer = intPrintRow To lvLog.Items.Count - 1
+        ' Rows printed on earlier pages are skipped; rows past the bottom margin go on the next
+        ' page.
+        Dim lastRow As Integer = intPrintRow + (e.MarginBounds.Bottom - 120) \ 20 - 1
+        For intRow As Integer = intPrintRow To Math.Min(lastRow, lvLog.Items.Count - 1)
             item = lvLog.Items(intRow)
-            If posY + 20 > e.MarginBounds.Bottom Then
-                intPrintRow = intRow
-                e.HasMorePages = True
-                Exit For
-            End If
             e.Graphics.DrawString(item.Text, printFont, Brushes.Black, 20, posY)
             ' These x offsets line up under the titles in the header string, so change both
             ' together.
@@ -555,6 +551,8 @@ Partial Public Class FormLogClock
             e.Graphics.DrawString(item.SubItems(9).Text, printFont, Brushes.Black, 670, posY)
             posY += 20
         Next
+        intPrintRow = lastRow + 1
+        e.HasMorePages = intPrintRow < lvLog.Items.Count
         If Not e.HasMorePages Then intPrintRow = 0
         printFont.Dispose()
     End Sub

@@ -439,6 +439,9 @@ Partial Public Class swlog
 
         Dim intY As Integer = 0
         Dim printFont As New Font("Times New Roman", 10)
+        ' Rows printed on earlier pages are skipped; rows past the bottom margin go on the next
+        ' page, under the same headers.
+        Dim lastRow As Integer = intPrintRow + (e.MarginBounds.Bottom - 100) \ 20 - 1
         intY = 30
         e.Graphics.DrawString(LocalNow4, printFont, Brushes.Black, 20, intY)
         ' Each branch prints the date, start and end subitems that match the current 12/24 and
@@ -449,13 +452,8 @@ Partial Public Class swlog
             ' 550, 630 and 710 used below.
             e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     Local Date      Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+            For intRow As Integer = intPrintRow To Math.Min(lastRow, lvLogswl.Items.Count - 1)
                 Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
-                If intY + 20 > e.MarginBounds.Bottom Then
-                    intPrintRow = intRow
-                    e.HasMorePages = True
-                    Exit For
-                End If
                 e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
@@ -473,13 +471,8 @@ Partial Public Class swlog
             intY = 50
             e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     Local Date      Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+            For intRow As Integer = intPrintRow To Math.Min(lastRow, lvLogswl.Items.Count - 1)
                 Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
-                If intY + 20 > e.MarginBounds.Bottom Then
-                    intPrintRow = intRow
-                    e.HasMorePages = True
-                    Exit For
-                End If
                 e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
@@ -497,13 +490,8 @@ Partial Public Class swlog
             intY = 50
             e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     UTC Date        Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+            For intRow As Integer = intPrintRow To Math.Min(lastRow, lvLogswl.Items.Count - 1)
                 Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
-                If intY + 20 > e.MarginBounds.Bottom Then
-                    intPrintRow = intRow
-                    e.HasMorePages = True
-                    Exit For
-                End If
                 e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
@@ -521,13 +509,8 @@ Partial Public Class swlog
             intY = 50
             e.Graphics.DrawString("Freq            Station              City                     State/Country       Band         Mode     SINPO     UTC Date        Start              End", printFont, Brushes.Black, 20, intY)
             intY = intY + 50
-            For intRow As Integer = intPrintRow To lvLogswl.Items.Count - 1
+            For intRow As Integer = intPrintRow To Math.Min(lastRow, lvLogswl.Items.Count - 1)
                 Dim swLogEntry As ListViewItem = lvLogswl.Items(intRow)
-                If intY + 20 > e.MarginBounds.Bottom Then
-                    intPrintRow = intRow
-                    e.HasMorePages = True
-                    Exit For
-                End If
                 e.Graphics.DrawString(swLogEntry.Text, printFont, Brushes.Black, 20, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(1).Text, printFont, Brushes.Black, 90, intY)
                 e.Graphics.DrawString(swLogEntry.SubItems(2).Text, printFont, Brushes.Black, 180, intY)
@@ -542,8 +525,8 @@ Partial Public Class swlog
                 intY = intY + 20
             Next
         End If
-        ' Rows printed on earlier pages are skipped; a row that would pass the bottom margin goes
-        ' on the next page, under the same headers.
+        intPrintRow = lastRow + 1
+        e.HasMorePages = intPrintRow < lvLogswl.Items.Count
         If Not e.HasMorePages Then intPrintRow = 0
         printFont.Dispose()
 
