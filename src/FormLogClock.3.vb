@@ -38,7 +38,7 @@ Partial Public Class FormLogClock
 
                 ' Each line must hold at least ten tab-separated fields, and fields past the tenth
                 ' are ignored. A shorter line throws an exception that the Catch below handles,
-                ' which ends loading; rows already added stay in the list and are counted.
+                ' which ends loading and drops the rows already added.
                 Dim itm As New ListViewItem(strItems(0))
                 itm.SubItems.Add(strItems(1))
                 itm.SubItems.Add(strItems(2))

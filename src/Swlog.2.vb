@@ -146,17 +146,16 @@ Partial Public Class swlog
             Dim fstreamSWL As Stream = ofd2.OpenFile
 
             ' Read as UTF-8, the encoding the log's StreamWriters write. Using closes the file also
-            ' when a bad line stops the load.
+            ' when a read fails.
             Using srSWL As New StreamReader(fstreamSWL, System.Text.Encoding.UTF8)
             srSWL.BaseStream.Seek(0, SeekOrigin.Begin)
             lvLogswl.Items.Clear()
 
             While srSWL.Peek() > -1
 
-                ' Each line must hold at least 17 tab-separated fields. A shorter line throws at
-                ' the SubItems adds below, the Catch stops the load, and the remaining lines are
-                ' skipped.
-                Dim LineItemsSWL() As String = Split(srSWL.ReadLine, vbTab)
+                ' The 16 tabs added give every line at least 17 fields: the fields a short line
+                ' lacks load empty, so every line of the file is in the list that saves rewrite.
+                Dim LineItemsSWL() As String = Split(srSWL.ReadLine & New String(vbTab(0), 16), vbTab)
                 ReDim Preserve LineItemsSWL(LineItemsSWL.Count - 1)
 
                 Dim iSWL As New ListViewItem(LineItemsSWL(0))
@@ -268,8 +267,8 @@ Partial Public Class swlog
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Info")
-            ' After a load error the rows read so far are dropped and blnSWLpast stays False, so
-            ' saves append to the file and the lines not loaded are kept.
+            ' After a read error the rows read so far are dropped and blnSWLpast stays False, so
+            ' the next save appends to the file and the lines not loaded are kept.
             lvLogswl.Items.Clear()
             intLogCount = 0
             Exit Sub

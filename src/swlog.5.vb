@@ -220,9 +220,9 @@ Partial Public Class swlog
 
         Dim dblMHz As Double
 
-        ' An empty frequency leaves the previous band list and selection untouched, because the
-        ' clear below is skipped.
-        If swlFreq = "" Then Exit Sub
+        ' A frequency that is empty or no number leaves the previous band list and selection
+        ' untouched, because the clear below is skipped.
+        If Not IsNumeric(swlFreq) Then Exit Sub
 
         cbxBand.Items.Clear()
         ' CDbl follows the current culture and throws on text that is not a number.

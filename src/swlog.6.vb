@@ -153,9 +153,9 @@ Partial Public Class swlog
     End Sub
 
     Private Sub ShowEditBandCbx()
-        ' An empty frequency leaves the previous band list in place, because the list is cleared
-        ' only inside this check.
-        If swlFreq <> "" Then
+        ' A frequency that is empty or no number leaves the previous band list in place, because
+        ' the list is cleared only inside this check.
+        If IsNumeric(swlFreq) Then
             ' Cleared first so the list reflects only the current frequency and does not pile up
             ' across openings.
             cbxEditBand.Items.Clear()

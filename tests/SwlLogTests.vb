@@ -160,15 +160,23 @@ Public Class SwlLogTests
     End Sub
 
     <Fact>
-    Public Sub ABadLineStopsTheLoadButTheLogKeepsAllItsLines()
+    Public Sub AShortLineLoadsEmptyFieldsAndEverySaveKeepsAllTheLines()
         Ui.Run(Sub()
-                   Dim swl = OpenSwl(Row("6000", "A", "49M", "AM"), "short line", Row("6010", "B", "49M", "AM"))
-                   Assert.Contains(Ui.Seen, Function(s) s.StartsWith("Info"))
+                   Dim swl = OpenSwl(Row("6000", "A", "49M", "AM"), "broken line", Row("6010", "B", "49M", "AM"))
+                   Assert.StartsWith("Welcome Back", Ui.Seen.Last())
+                   Assert.Equal(3, swl.lvLogswl.Items.Count)
                    File.Open(LogFile, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+                   ' Its frequency is no number: a click and the edit panel leave the bands alone.
+                   swl.lvLogswl.Items(1).Focused = True
+                   Ui.CallPrivate(swl, "lvLogswl_Click", swl.lvLogswl, EventArgs.Empty)
+                   Ui.CallPrivate(swl, "lvLogswl_DoubleClick", swl.lvLogswl, EventArgs.Empty)
+                   swl.grpEdit.Visible = False
                    LogStation(swl, "5000", "WWV")
                    swl.butSaveSWL.PerformClick()
-                   Assert.Equal(4, File.ReadAllLines(LogFile).Length)
+                   LogStation(swl, "9650", "VOA")
+                   swl.butSaveSWL.PerformClick()
                    swl.Close()
+                   Assert.Equal({"6000", "broken line", "6010", "5000", "9650"}, File.ReadAllLines(LogFile).Select(Function(l) l.Split(vbTab(0))(0)))
                End Sub)
     End Sub
 
