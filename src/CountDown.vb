@@ -1,7 +1,6 @@
 Public Class CountDown
 
     Dim CDsetTime As Date
-    Dim x As New Date
     Dim totalCDsecs As Integer = 0
 
     Private Sub TimerDown_Tick(sender As Object, e As EventArgs) Handles TimerDown.Tick
@@ -38,8 +37,7 @@ Public Class CountDown
         labNUDhrs.Text = NUDhrs.Value.ToString("00")
         ' Only the time of day is used. The upper limits of 23, 59 and 59 keep these values valid
         ' for the DateTime constructor.
-        x = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
-        CDsetTime = x
+        CDsetTime = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
         labCDtime.Text = CDsetTime.ToString("HH:mm:ss")
         butCDStart.Enabled = True
         butCDclear.Enabled = True
@@ -47,8 +45,7 @@ Public Class CountDown
 
     Private Sub NUDmins_ValueChanged(sender As Object, e As EventArgs) Handles NUDmins.ValueChanged
         labNUDmins.Text = NUDmins.Value.ToString("00")
-        x = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
-        CDsetTime = x
+        CDsetTime = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
         labCDtime.Text = CDsetTime.ToString("HH:mm:ss")
         butCDStart.Enabled = True
         butCDclear.Enabled = True
@@ -56,8 +53,7 @@ Public Class CountDown
 
     Private Sub NUDsecs_ValueChanged(sender As Object, e As EventArgs) Handles NUDsecs.ValueChanged
         labNUDsecs.Text = NUDsecs.Value.ToString("00")
-        x = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
-        CDsetTime = x
+        CDsetTime = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
         labCDtime.Text = CDsetTime.ToString("HH:mm:ss")
         butCDStart.Enabled = True
         butCDclear.Enabled = True
@@ -65,8 +61,7 @@ Public Class CountDown
 
     Private Sub butCDStart_Click(sender As Object, e As EventArgs) Handles butCDStart.Click
         TimerDown.Enabled = True
-        x = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
-        CDsetTime = x
+        CDsetTime = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
         labCDtime.Text = CDsetTime.ToString("HH:mm:ss")
         ' For example, 1 h 2 min 3 s gives 3600 + 120 + 3 = 3723. The largest possible total is
         ' 86399.
@@ -119,8 +114,7 @@ Public Class CountDown
     Private Sub butCDreset_Click(sender As Object, e As EventArgs) Handles butCDreset.Click
         TimerDown.Stop()
         TimerDown.Enabled = False
-        x = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
-        CDsetTime = x
+        CDsetTime = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
         labCDtime.Text = CDsetTime.ToString("HH:mm:ss")
         totalCDsecs = 0
         ProgressBar1.Value = 0
@@ -146,8 +140,7 @@ Public Class CountDown
         labNUDmins.Text = NUDmins.Value.ToString("00")
         labNUDsecs.Text = NUDsecs.Value.ToString("00")
 
-        x = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
-        CDsetTime = x
+        CDsetTime = New DateTime(1, 1, 1, NUDhrs.Value, NUDmins.Value, NUDsecs.Value)
         labCDtime.Text = CDsetTime.ToString("HH:mm:ss")
         totalCDsecs = 0
         ProgressBar1.Value = 0
@@ -171,7 +164,7 @@ Public Class CountDown
     ''' Runs on FormClosed. The timer is stopped so no tick reaches the closed form, and Background
     ''' play does not hold up closing.
     ''' </summary>
-    Private Sub CountDown_FormClosing(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub CountDown_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         TimerDown.Stop()
         TimerDown.Enabled = False
         My.Computer.Audio.Play(My.Resources.C704, AudioPlayMode.Background)

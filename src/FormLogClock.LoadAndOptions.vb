@@ -123,7 +123,7 @@ Partial Public Class FormLogClock
         Catch ex As Exception
             ' Any failure while opening, reading or converting a line ends up here. The rows read
             ' so far are dropped, and saves append to the file, so the lines not loaded are kept.
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
             lvLog.Items.Clear()
             logcountstat = 0
             lblStatNumIDs.Text = logcountstat.ToString

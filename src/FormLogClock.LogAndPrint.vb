@@ -15,8 +15,6 @@ Partial Public Class FormLogClock
 
         WritePSIDlabs() 'ReWrite PSID labels
 
-        csname = csname 'define callsign input
-
         TimerLogButLock.Stop()
         OverTimer.Stop()
         TimerRemain.Stop()
@@ -29,10 +27,6 @@ Partial Public Class FormLogClock
 
         Dim DateL As String = dtmLocal.ToShortDateString
         Dim DateU As String = dtmUTC.ToShortDateString
-        Dim DateLs As String = dtmLocal.ToShortDateString
-        Dim DateUs As String = dtmUTC.ToShortDateString
-        Dim DateLc As String = dtmLocal.ToShortDateString
-        Dim DateUc As String = dtmUTC.ToShortDateString
         Dim strlocaltime12 As String = dtmLocal.ToLongTimeString
         Dim strutctime12 As String = dtmUTC.ToLongTimeString
         Dim strlocaltime24 As String = dtmLocal.ToString("HH:mm:ss")
@@ -251,7 +245,7 @@ Partial Public Class FormLogClock
         End If ' end morse check
 
         'Establish CS path and file name
-        strPathFileName = "C:\KB3SWWlogs\" & csFileLog + ".txt"
+        strPathFileName = logPath & csFileLog + ".txt"
 
         ' The path is kept in settings so the same log file is used on the next start.
         My.Settings.strPathFileName = strPathFileName ' set new info to settings
@@ -323,8 +317,7 @@ Partial Public Class FormLogClock
             If Not IO.Directory.Exists(logPath) Then IO.Directory.CreateDirectory(logPath)
             Try
                 ' the output file is set to the path and append is true
-                Dim fileOutput As String = strPathFileName
-                Dim fileStream As New StreamWriter(fileOutput, True)
+                Dim fileStream As New StreamWriter(strPathFileName, True)
 
                 Dim item As ListViewItem
 
@@ -340,7 +333,7 @@ Partial Public Class FormLogClock
 
             Catch ex As Exception
 
-                MessageBox.Show(ex.Message.ToString, "Info")
+                MessageBox.Show(ex.Message, "Info")
 
             End Try
 
@@ -375,8 +368,7 @@ Partial Public Class FormLogClock
         'then open the file to write data and append tabs after each field
         Try
             ' the output file is set to the path and append is true
-            Dim fileOutput As String = strPathFileName
-            Dim fileStream As New StreamWriter(fileOutput, True)
+            Dim fileStream As New StreamWriter(strPathFileName, True)
 
             Dim item As ListViewItem
 
@@ -390,7 +382,7 @@ Partial Public Class FormLogClock
 
         Catch ex As Exception
 
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
 
         End Try
 
@@ -581,7 +573,7 @@ Partial Public Class FormLogClock
     ''' <summary>
     ''' This handler runs on FormClosed, so the log is saved after the form has already closed.
     ''' </summary>
-    Private Sub formLogClock_FormClosing(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FormLogClock_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 
         If blnLogId = True Then ' If a log is open save and close the log
 

@@ -15,9 +15,9 @@ Partial Public Class FormLogClock
 
         ' Minutes is only the minutes part and Seconds is truncated, so 1:05:30 left shows "5:30",
         ' and 1:59.8 left shows "1:59".
-        Dim diff5b As TimeSpan = dtrLogTimeDue - dtLclDtTmNow
+        Dim timeLeft As TimeSpan = dtrLogTimeDue - dtLclDtTmNow
 
-        labLogTimeLeft.Text = diff5b.Minutes.ToString("0") + ":" + diff5b.Seconds.ToString("00")
+        labLogTimeLeft.Text = timeLeft.Minutes.ToString("0") + ":" + timeLeft.Seconds.ToString("00")
 
         ' These bands compare the label text, not a time, character by character: "9:59" > "2:00"
         ' because '9' > '2'. The bands and the exact matches below depend on the "m:ss" format
@@ -240,17 +240,17 @@ Partial Public Class FormLogClock
 
         ' Overtime is measured from logstarttime, the last ID, not from the due time, which
         ' matches the "TIME ELAPSED SINCE LAST ID" caption.
-        Dim diff5b As TimeSpan = dtLclDtTmNow - logstarttime
+        Dim timeElapsed As TimeSpan = dtLclDtTmNow - logstarttime
 
         ' Under one minute only seconds show, e.g. "45". "30:00" can therefore only match once a
         ' full minutes part is present. Hours are dropped, as in the countdown.
-        If diff5b.Minutes < 1 Then
+        If timeElapsed.Minutes < 1 Then
 
-            labLogTimeLeft.Text = diff5b.Seconds.ToString("00")
+            labLogTimeLeft.Text = timeElapsed.Seconds.ToString("00")
 
         Else
 
-            labLogTimeLeft.Text = diff5b.Minutes.ToString("0") + ":" + diff5b.Seconds.ToString("00")
+            labLogTimeLeft.Text = timeElapsed.Minutes.ToString("0") + ":" + timeElapsed.Seconds.ToString("00")
 
         End If
 
@@ -311,9 +311,9 @@ Partial Public Class FormLogClock
 
             End If
 
-            ' An OK-only MsgBox returns MsgBoxResult.Ok, which is 1, so this branch runs when the
-            ' box is dismissed with OK.
-            If CDbl(CStr(MsgBox("It has been 30-minutes since your last ID!", , "Still Rag-Chewing?"))) = 1 Then
+            ' An OK-only MsgBox returns MsgBoxResult.Ok, so this branch runs when the box is dismissed
+            ' with OK.
+            If MsgBox("It has been 30-minutes since your last ID!", , "Still Rag-Chewing?") = MsgBoxResult.Ok Then
 
                 blnClearHit = True
 

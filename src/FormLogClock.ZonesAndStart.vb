@@ -72,7 +72,6 @@ Partial Public Class FormLogClock
 
         End If
 
-        OtherZone:
         If bln12HrOn = True Then
             ' Other zones are fixed hour offsets from local time, which assumes every zone shares
             ' the local daylight state. Local 10:15 shows Eastern 11:15, Mountain 09:15 and
@@ -158,7 +157,6 @@ Partial Public Class FormLogClock
         End If
 
 
-        OtherZone:
         If bln12HrOn = True Then
             ' From Mountain time, Eastern is +2, Central +1 and Pacific -1. Local 10:15 gives
             ' 12:15, 11:15 and 09:15.
@@ -241,7 +239,6 @@ Partial Public Class FormLogClock
 
         End If
 
-        OtherZone:
         If bln12HrOn = True Then
             ' From Pacific time, every other zone is ahead: Eastern +3, Central +2 and Mountain
             ' +1.
@@ -292,7 +289,7 @@ Partial Public Class FormLogClock
         ' A stored frequency of zero is treated as never set. It falls back to 160m SSB at 1800
         ' kHz.
         If CDbl(dbiFreq) = 0 Then
-            dbiFreq = CStr(1800)
+            dbiFreq = "1800"
             lbx160.Visible = True 'Load band 160 frequencies
             lbx160.SelectedItem = "1800" 'Show first item on list box 160M
             strMode = "SSB"
@@ -509,11 +506,10 @@ Partial Public Class FormLogClock
     Private Sub GetCSName()
 
         Dim backtoform As String = "" 'To hold return value of a sub
-        Dim fileread As String = foldPast 'default-path for open read
 
         ' Each line is split on ":". The file path comes from foldPast, so foldPast must be set
         ' before this is called.
-        Using MyReader As New TextFieldParser(fileread)
+        Using MyReader As New TextFieldParser(foldPast)
             MyReader.TextFieldType = FieldType.Delimited
             MyReader.SetDelimiters(":")
             While Not MyReader.EndOfData
@@ -528,7 +524,7 @@ Partial Public Class FormLogClock
                             ' Every field of a matching row overwrites the result, so the last
                             ' field of the last matching line wins. For "K1ABC:John:Smith" the
                             ' name shown is "Smith".
-                            backtoform = currentField.Substring(0)
+                            backtoform = currentField
 
                         End If
                     Next
@@ -567,9 +563,8 @@ Partial Public Class FormLogClock
         lbxContact.Items.Clear()
 
         'Open the file directory from MyReader file
-        Dim fileread As String = foldPast 'default-path for open read
 
-        Using MyReader As New TextFieldParser(fileread)
+        Using MyReader As New TextFieldParser(foldPast)
             MyReader.TextFieldType = FieldType.Delimited
             MyReader.SetDelimiters(":")
             While Not MyReader.EndOfData

@@ -11,11 +11,11 @@ Public Class StopWatch
     Dim blnSplit As Boolean = False
     Dim blnStop As Boolean = False
     ''' <summary>
-    ''' y and z hold the last split and stop numbers used. Each new row takes the incremented value
-    ''' as its first column.
+    ''' intSplitNumber and intStopNumber hold the last split and stop numbers used. Each new row
+    ''' takes the incremented value as its first column.
     ''' </summary>
-    Dim y As Integer = 0
-    Dim z As Integer = 0
+    Dim intSplitNumber As Integer = 0
+    Dim intStopNumber As Integer = 0
     Dim intPrintRow As Integer 'first row of the page being printed
     Dim stopelement As String()
     Dim splitelement As String()
@@ -77,8 +77,8 @@ Public Class StopWatch
         TimerElapse.Enabled = False
         grpStop.Visible = True
         grpPrint.Visible = True
-        z = z + 1
-        Dim lvwStopTime As New ListViewItem(z)
+        intStopNumber = intStopNumber + 1
+        Dim lvwStopTime As New ListViewItem(intStopNumber)
         lvwStopTime.SubItems.Add(labStopWatch.Text)
         lsvwStop.Items.Add(lvwStopTime)
         lsvwStop.EnsureVisible(lsvwStop.Items.Count - 1)
@@ -87,8 +87,8 @@ Public Class StopWatch
         If lsvwSplit.Items.Count <> 0 Then
             grpSplit.Visible = True
             grpAll.Visible = True
-            y = y + 1
-            Dim lvwSplitTime As New ListViewItem(y)
+            intSplitNumber = intSplitNumber + 1
+            Dim lvwSplitTime As New ListViewItem(intSplitNumber)
             lvwSplitTime.ForeColor = Color.LightSalmon
             lvwSplitTime.SubItems.Add(labStopWatch.Text + "_")
             lsvwSplit.Items.Add(lvwSplitTime)
@@ -99,8 +99,8 @@ Public Class StopWatch
     End Sub
 
     Private Sub butELsplit_Click(sender As Object, e As EventArgs) Handles butELsplit.Click
-        y = y + 1
-        Dim lvwSplitTime As New ListViewItem(y)
+        intSplitNumber = intSplitNumber + 1
+        Dim lvwSplitTime As New ListViewItem(intSplitNumber)
         lvwSplitTime.SubItems.Add(labStopWatch.Text)
         lsvwSplit.Items.Add(lvwSplitTime)
         lsvwSplit.EnsureVisible(lsvwSplit.Items.Count - 1)
@@ -125,8 +125,8 @@ Public Class StopWatch
         lblLastTime.Text = ""
         ' The counters restart at 1 but the lists are not cleared, so new rows can repeat numbers
         ' already shown.
-        y = 0
-        z = 0
+        intSplitNumber = 0
+        intStopNumber = 0
     End Sub
 
     Private Sub butStopClear_Click(sender As Object, e As EventArgs) Handles butStopClear.Click
@@ -134,7 +134,7 @@ Public Class StopWatch
         grpAll.Visible = False
         lsvwStop.Items.Clear()
         blnStop = False
-        z = 0
+        intStopNumber = 0
         If Not blnStop And Not blnSplit Then
             grpPrint.Visible = False
         End If
@@ -180,7 +180,7 @@ Public Class StopWatch
             labStopWatch.ForeColor = Color.Lime
             labStopWatch.Text = "00:00:00.00"
             Stopwatch.Reset()
-            z = 0
+            intStopNumber = 0
             If Not blnStop And Not blnSplit Then
                 grpPrint.Visible = False
             End If
@@ -195,7 +195,7 @@ Public Class StopWatch
         lblLastTime.ForeColor = Color.Yellow
         lblLastTime.Text = ""
         blnSplit = False
-        y = 0
+        intSplitNumber = 0
         If Not blnStop And Not blnSplit Then
             grpPrint.Visible = False
         End If
@@ -235,7 +235,7 @@ Public Class StopWatch
             lblLastTime.ForeColor = Color.Yellow
             lblLastTime.Text = ""
             blnSplit = False
-            y = 0
+            intSplitNumber = 0
             If Not blnStop And Not blnSplit Then
                 grpPrint.Visible = False
             End If
@@ -246,14 +246,14 @@ Public Class StopWatch
         grpStop.Visible = False
         lsvwStop.Items.Clear()
         blnStop = False
-        z = 0
+        intStopNumber = 0
         grpSplit.Visible = False
         lsvwSplit.Items.Clear()
         lblLastTime.Visible = False
         lblLastTime.ForeColor = Color.Yellow
         lblLastTime.Text = ""
         blnSplit = False
-        y = 0
+        intSplitNumber = 0
         labStopWatch.ForeColor = Color.Lime
         labStopWatch.Text = "00:00:00.00"
         Stopwatch.Reset()
@@ -318,8 +318,8 @@ Public Class StopWatch
             Stopwatch.Reset()
             lblLastTime.ForeColor = Color.Yellow
             lblLastTime.Visible = False
-            y = 0
-            z = 0
+            intSplitNumber = 0
+            intStopNumber = 0
         End If
     End Sub
 
@@ -331,7 +331,7 @@ Public Class StopWatch
     ''' This handles FormClosed. The timer is stopped so no tick touches the closed form, and the
     ''' sound plays in the background so the handler returns at once.
     ''' </summary>
-    Private Sub StopWatch_FormClosing(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub StopWatch_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         TimerElapse.Stop()
         TimerElapse.Enabled = False
         My.Computer.Audio.Play(My.Resources.C704, AudioPlayMode.Background)

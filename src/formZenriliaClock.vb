@@ -17,8 +17,8 @@ Public Class formZenriliaClock
     ''' True means silent. This must agree with the designer's initial "CHIME OFF" button text.
     ''' </summary>
     Dim blnChimeOff As Boolean = True
-    Dim tophour As String
-    Dim zerominutes As String
+    Dim minutesNow As String
+    Dim minutesLast As String
     ''' <summary>
     ''' Fills every label at once, so the designer placeholder text isn't shown during the first
     ''' 1000 ms before the timer's first tick.
@@ -34,7 +34,7 @@ Public Class formZenriliaClock
     ''' <summary>
     ''' Handles FormClosed, so the close can no longer be cancelled when the sound starts.
     ''' </summary>
-    Private Sub swwclock_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub formZenriliaClock_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         My.Computer.Audio.Play(My.Resources.C704, AudioPlayMode.Background)
     End Sub
 
@@ -195,11 +195,11 @@ Public Class formZenriliaClock
 
         ' This reads the time stored by the previous MainMC call, about one tick old, because
         ' MainMC refreshes it only afterwards. The chime therefore sounds on the tick after the
-        ' first refresh in minute 00, whichever second that refresh landed on; zerominutes holds
+        ' first refresh in minute 00, whichever second that refresh landed on; minutesLast holds
         ' the minutes of the refresh before it.
-        tophour = dateLocalNow2.ToString("mm")
-        If tophour = "00" And zerominutes <> "00" Then CheckMinutes()
-        zerominutes = tophour
+        minutesNow = dateLocalNow2.ToString("mm")
+        If minutesNow = "00" And minutesLast <> "00" Then CheckMinutes()
+        minutesLast = minutesNow
         MainMC()
     End Sub
 

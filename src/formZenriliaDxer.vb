@@ -1221,7 +1221,7 @@ Public Class formZenriliaDxer
     ''' Despite its name, this handles FormClosed, so it runs after the form has closed. It runs for
     ''' the CLOSE button and the title-bar close alike.
     ''' </summary>
-    Private Sub zenriliaDXer_FormClosing(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub formZenriliaDxer_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         My.Computer.Audio.Play(My.Resources.C704, AudioPlayMode.Background)
     End Sub
 

@@ -547,7 +547,7 @@ Partial Public Class swlog
 
     End Sub
 
-    Private Sub swLog_FormClosing(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub swlog_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' The three toggles are stored on close so the next session starts with them.
         My.Settings.bln12OnSWL = bln12OnSWL

@@ -455,7 +455,7 @@ Partial Public Class swlog
             MsgBox("Log Successfully Saved", MsgBoxStyle.OkOnly, "Success")
         Catch ex As Exception
             ' The save button stays as the log's rewrite left it: on if that failed.
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
         End Try
         ' These two lines run whether or not the write succeeded.
         blnSWLpast = True  'only do this once / initial start

@@ -4,7 +4,7 @@ Imports System.Text
 Partial Public Class swlog
     Inherits System.Windows.Forms.Form
 
-    Private Sub swwlog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub swlog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' grabLocalZone4 and dls4 must already be set before Load, because this reads both.
         SetStandDayZone()
@@ -88,13 +88,11 @@ Partial Public Class swlog
         If Not File.Exists(strSWLlogPath) Then
             ' File.Create returns an open stream. It is closed here so the StreamWriter below can
             ' open the same path.
-            Dim fs1 = File.Create(strSWLlogPath)
-            fs1.Close()
+            File.Create(strSWLlogPath).Close()
         End If
 
         Try
-            Dim sPath3 As String = strSWLlogPath
-            Using swSWL As New StreamWriter(sPath3, True)
+            Using swSWL As New StreamWriter(strSWLlogPath, True)
             For Each lvSWL As ListViewItem In lvLogswl.Items
                 ' One line per row: the item text plus SubItems 1 to 16, tab-separated. This is
                 ' the 17-field layout the loader splits on, and every row must have 16 subitems.
@@ -113,7 +111,7 @@ Partial Public Class swlog
             butSaveSWL.Enabled = False
         Catch ex As Exception
             ' A failed save leaves the button on, so the log can be saved again.
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
         End Try
 
         intStartCount = lvLogswl.Items.Count
@@ -137,10 +135,10 @@ Partial Public Class swlog
             Exit Sub
         End If
 
-        Dim strSWLdatum As String = ""
-        Dim strSWLEDIT1 As String = ""
-        Dim strSWLEDIT2 As String = ""
-        Dim strSWLEDIT3 As String = ""
+        Dim strSWLfreq As String = ""
+        Dim strSWLstation As String = ""
+        Dim strSWLcity As String = ""
+        Dim strSWLcountry As String = ""
 
         Try
             Dim fstreamSWL As Stream = ofd2.OpenFile
@@ -180,24 +178,24 @@ Partial Public Class swlog
 
                 ' Field 0 is the frequency, field 1 the station, field 2 the city and field 3 the
                 ' country. Each is added to its picker once, matched by exact string.
-                strSWLdatum = LineItemsSWL(0)
-                If Not cbxFreqAll.Items.Contains(strSWLdatum) Then
-                    cbxFreqAll.Items.Add(strSWLdatum)
+                strSWLfreq = LineItemsSWL(0)
+                If Not cbxFreqAll.Items.Contains(strSWLfreq) Then
+                    cbxFreqAll.Items.Add(strSWLfreq)
                 End If
 
-                strSWLEDIT1 = LineItemsSWL(1)
-                If Not cbxStation.Items.Contains(strSWLEDIT1) Then
-                    cbxStation.Items.Add(strSWLEDIT1)
+                strSWLstation = LineItemsSWL(1)
+                If Not cbxStation.Items.Contains(strSWLstation) Then
+                    cbxStation.Items.Add(strSWLstation)
                 End If
 
-                strSWLEDIT2 = LineItemsSWL(2)
-                If Not cbxCity.Items.Contains(strSWLEDIT2) Then
-                    cbxCity.Items.Add(strSWLEDIT2)
+                strSWLcity = LineItemsSWL(2)
+                If Not cbxCity.Items.Contains(strSWLcity) Then
+                    cbxCity.Items.Add(strSWLcity)
                 End If
 
-                strSWLEDIT3 = LineItemsSWL(3)
-                If Not cbxCountry.Items.Contains(strSWLEDIT3) Then
-                    cbxCountry.Items.Add(strSWLEDIT3)
+                strSWLcountry = LineItemsSWL(3)
+                If Not cbxCountry.Items.Contains(strSWLcountry) Then
+                    cbxCountry.Items.Add(strSWLcountry)
                 End If
 
                 intLogCount += 1
@@ -266,7 +264,7 @@ Partial Public Class swlog
                     & vbCrLf & "Successfully Loaded", MsgBoxStyle.OkOnly, "Welcome Back")
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
             ' After a read error the rows read so far are dropped and blnSWLpast stays False, so
             ' the next save appends to the file and the lines not loaded are kept.
             lvLogswl.Items.Clear()
@@ -285,8 +283,7 @@ Partial Public Class swlog
         ' Deleting an existing file means WriteSWLlog's appending writer starts from an empty
         ' file, so the result is a full rewrite.
         If Not File.Exists(strSWLlogPath) Then
-            Dim fs1 = File.Create(strSWLlogPath)
-            fs1.Close()
+            File.Create(strSWLlogPath).Close()
         Else
             My.Computer.FileSystem.DeleteFile(strSWLlogPath)
         End If
@@ -297,14 +294,12 @@ Partial Public Class swlog
     Private Sub WriteSWLlog(sender As Object, e As EventArgs)
 
         If Not File.Exists(strSWLlogPath) Then
-            Dim fs1 = File.Create(strSWLlogPath)
-            fs1.Close()
+            File.Create(strSWLlogPath).Close()
         End If
 
         Try
-            Dim sPath3 As String = strSWLlogPath
 
-            Using swSWL As New StreamWriter(sPath3, True)
+            Using swSWL As New StreamWriter(strSWLlogPath, True)
             For Each lvSWL As ListViewItem In lvLogswl.Items
                 swSWL.WriteLine(lvSWL.Text & vbTab & lvSWL.SubItems(1).Text & vbTab & lvSWL.SubItems(2).Text _
                                 & vbTab & lvSWL.SubItems(3).Text & vbTab & lvSWL.SubItems(4).Text _
@@ -328,7 +323,7 @@ Partial Public Class swlog
 
         Catch ex As Exception
             ' The old file is gone: the button stays on, so the log can be saved again.
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
             butSaveSWL.Enabled = True
 
         End Try
