@@ -247,14 +247,6 @@ Partial Public Class swlog
         swlMode = cbxMode.Text
         swlSinpo = cbxSignal.Text & cbxInterference.Text & cbxNoise.Text & cbxPropagation.Text & cbxOverall.Text
 
-
-        strLDate = strLDate
-        strL12Start = strL12Start
-        strL24Start = strL24Start
-        strUDate = strUDate
-        strU12Start = strU12Start
-        strU24Start = strU24Start
-
         ' Only the end times are taken fresh. The date and start times stay as captured when
         ' logging began.
         strL12End = LocalNow4.ToString("h:mmt")
@@ -343,13 +335,6 @@ Partial Public Class swlog
         swlMode = cbxMode.Text
         swlSinpo = cbxSignal.Text & cbxInterference.Text & cbxNoise.Text & cbxPropagation.Text & cbxOverall.Text
 
-        strLDate = strLDate
-        strL12Start = strL12Start
-        strL24Start = strL24Start
-        strUDate = strUDate
-        strU12Start = strU12Start
-        strU24Start = strU24Start
-
         strL12End = ""
         strL24End = ""
         strU12End = ""
@@ -418,12 +403,12 @@ Partial Public Class swlog
         If blnBeepsSWL Then My.Computer.Audio.Play(My.Resources.C704, AudioPlayMode.Background)
         ' Settings are copied before the dialog so it opens with the document's printer. They are
         ' copied again after OK so the choices made in the dialog are used.
-        pnlLog.Document = PrintDocument2
-        PrintDocument2.PrinterSettings = pnlLog.PrinterSettings
-        pnlLog.AllowSomePages = True
+        PrintDialog2.Document = PrintDocument2
+        PrintDocument2.PrinterSettings = PrintDialog2.PrinterSettings
+        PrintDialog2.AllowSomePages = True
 
-        If (pnlLog.ShowDialog = DialogResult.OK) Then
-            PrintDocument2.PrinterSettings = pnlLog.PrinterSettings
+        If (PrintDialog2.ShowDialog = DialogResult.OK) Then
+            PrintDocument2.PrinterSettings = PrintDialog2.PrinterSettings
             PrintDocument2.PrintController = New StandardPrintController()
             PrintDocument2.Print()
         End If

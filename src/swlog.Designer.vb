@@ -126,7 +126,7 @@ Partial Class swlog
         Me.lblCurrentTag = New System.Windows.Forms.Label()
         Me.lblInfoCurrent = New System.Windows.Forms.Label()
         Me.PrintDocument2 = New System.Drawing.Printing.PrintDocument()
-        Me.pnlLog = New System.Windows.Forms.PrintDialog()
+        Me.PrintDialog2 = New System.Windows.Forms.PrintDialog()
         Me.PrintPreviewDialog2 = New System.Windows.Forms.PrintPreviewDialog()
         Me.TimerInfo = New System.Windows.Forms.Timer(Me.components)
         Me.lblSideOther = New System.Windows.Forms.Label()
@@ -1536,11 +1536,11 @@ Partial Class swlog
         Me.lblInfoCurrent.Text = "Waiting"
         Me.lblInfoCurrent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'pnlLog
+        'PrintDialog2
         '
-        Me.pnlLog.AllowSomePages = True
-        Me.pnlLog.Document = Me.PrintDocument2
-        Me.pnlLog.UseEXDialog = True
+        Me.PrintDialog2.AllowSomePages = True
+        Me.PrintDialog2.Document = Me.PrintDocument2
+        Me.PrintDialog2.UseEXDialog = True
         '
         'PrintPreviewDialog2
         '
@@ -1789,7 +1789,7 @@ Partial Class swlog
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents PrintDocument2 As System.Drawing.Printing.PrintDocument
-    Friend WithEvents pnlLog As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDialog2 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintPreviewDialog2 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents lblInfoEnd As System.Windows.Forms.Label
     Friend WithEvents lblEndTag As System.Windows.Forms.Label
