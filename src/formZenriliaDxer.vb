@@ -233,9 +233,7 @@ Public Class formZenriliaDxer
     ''' </summary>
     Private Sub Load15Clocks()
         Eastern()
-        ' ZoneStr.ToString would throw if ZoneStr were Nothing. Every zone sub assigns it, so the
-        ' call just above guarantees a value.
-        strZone(0) = ZoneStr.ToString
+        strZone(0) = ZoneStr
         LabelZone0.Text = strZone(0)
         intOffSet(0) = OffSetInt
         If bln12on = True Then
@@ -244,11 +242,11 @@ Public Class formZenriliaDxer
             LabelTime0.Text = DateAdd(DateInterval.Minute, intOffSet(0), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate0.Text = DateAdd(DateInterval.Minute, intOffSet(0), utcNow4).ToLongDateString
-        strUtcDiff(0) = OffSetStr.ToString
+        strUtcDiff(0) = OffSetStr
         LabelUtcDiff0.Text = strUtcDiff(0)
 
         Central()
-        strZone(1) = ZoneStr.ToString
+        strZone(1) = ZoneStr
         LabelZone1.Text = strZone(1)
         intOffSet(1) = OffSetInt
         If bln12on = True Then
@@ -257,11 +255,11 @@ Public Class formZenriliaDxer
             LabelTime1.Text = DateAdd(DateInterval.Minute, intOffSet(1), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate1.Text = DateAdd(DateInterval.Minute, intOffSet(1), utcNow4).ToLongDateString
-        strUtcDiff(1) = OffSetStr.ToString
+        strUtcDiff(1) = OffSetStr
         LabelUtcDiff1.Text = strUtcDiff(1)
 
         Mountain()
-        strZone(2) = ZoneStr.ToString
+        strZone(2) = ZoneStr
         LabelZone2.Text = strZone(2)
         intOffSet(2) = OffSetInt
         If bln12on = True Then
@@ -270,11 +268,11 @@ Public Class formZenriliaDxer
             LabelTime2.Text = DateAdd(DateInterval.Minute, intOffSet(2), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate2.Text = DateAdd(DateInterval.Minute, intOffSet(2), utcNow4).ToLongDateString
-        strUtcDiff(2) = OffSetStr.ToString
+        strUtcDiff(2) = OffSetStr
         LabelUtcDiff2.Text = strUtcDiff(2)
 
         Pacific()
-        strZone(3) = ZoneStr.ToString
+        strZone(3) = ZoneStr
         LabelZone3.Text = strZone(3)
         intOffSet(3) = OffSetInt
         If bln12on = True Then
@@ -283,11 +281,11 @@ Public Class formZenriliaDxer
             LabelTime3.Text = DateAdd(DateInterval.Minute, intOffSet(3), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate3.Text = DateAdd(DateInterval.Minute, intOffSet(3), utcNow4).ToLongDateString
-        strUtcDiff(3) = OffSetStr.ToString
+        strUtcDiff(3) = OffSetStr
         LabelUtcDiff3.Text = strUtcDiff(3)
 
         Alaskan()
-        strZone(4) = ZoneStr.ToString
+        strZone(4) = ZoneStr
         LabelZone4.Text = strZone(4)
         intOffSet(4) = OffSetInt
         If bln12on = True Then
@@ -296,11 +294,11 @@ Public Class formZenriliaDxer
             LabelTime4.Text = DateAdd(DateInterval.Minute, intOffSet(4), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate4.Text = DateAdd(DateInterval.Minute, intOffSet(4), utcNow4).ToLongDateString
-        strUtcDiff(4) = OffSetStr.ToString
+        strUtcDiff(4) = OffSetStr
         LabelUtcDiff4.Text = strUtcDiff(4)
 
         Hawaiian()
-        strZone(5) = ZoneStr.ToString
+        strZone(5) = ZoneStr
         LabelZone5.Text = strZone(5)
         intOffSet(5) = OffSetInt
         If bln12on = True Then
@@ -309,11 +307,11 @@ Public Class formZenriliaDxer
             LabelTime5.Text = DateAdd(DateInterval.Minute, intOffSet(5), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate5.Text = DateAdd(DateInterval.Minute, intOffSet(5), utcNow4).ToLongDateString
-        strUtcDiff(5) = OffSetStr.ToString
+        strUtcDiff(5) = OffSetStr
         LabelUtcDiff5.Text = strUtcDiff(5)
 
         Afghanistan()
-        strZone(6) = ZoneStr.ToString
+        strZone(6) = ZoneStr
         LabelZone6.Text = strZone(6)
         intOffSet(6) = OffSetInt
         If bln12on = True Then
@@ -322,11 +320,11 @@ Public Class formZenriliaDxer
             LabelTime6.Text = DateAdd(DateInterval.Minute, intOffSet(6), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate6.Text = DateAdd(DateInterval.Minute, intOffSet(6), utcNow4).ToLongDateString
-        strUtcDiff(6) = OffSetStr.ToString
+        strUtcDiff(6) = OffSetStr
         LabelUtcDiff6.Text = strUtcDiff(6)
 
         CenAustralia()
-        strZone(7) = ZoneStr.ToString
+        strZone(7) = ZoneStr
         LabelZone7.Text = strZone(7)
         intOffSet(7) = OffSetInt
         If bln12on = True Then
@@ -335,11 +333,11 @@ Public Class formZenriliaDxer
             LabelTime7.Text = DateAdd(DateInterval.Minute, intOffSet(7), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate7.Text = DateAdd(DateInterval.Minute, intOffSet(7), utcNow4).ToLongDateString
-        strUtcDiff(7) = OffSetStr.ToString
+        strUtcDiff(7) = OffSetStr
         LabelUtcDiff7.Text = strUtcDiff(7)
 
         CentralAsia()
-        strZone(8) = ZoneStr.ToString
+        strZone(8) = ZoneStr
         LabelZone8.Text = strZone(8)
         intOffSet(8) = OffSetInt
         If bln12on = True Then
@@ -348,11 +346,11 @@ Public Class formZenriliaDxer
             LabelTime0.Text = DateAdd(DateInterval.Minute, intOffSet(0), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate8.Text = DateAdd(DateInterval.Minute, intOffSet(8), utcNow4).ToLongDateString
-        strUtcDiff(8) = OffSetStr.ToString
+        strUtcDiff(8) = OffSetStr
         LabelUtcDiff8.Text = strUtcDiff(8)
 
         CentralEurope()
-        strZone(9) = ZoneStr.ToString
+        strZone(9) = ZoneStr
         LabelZone9.Text = strZone(9)
         intOffSet(9) = OffSetInt
         If bln12on = True Then
@@ -361,11 +359,11 @@ Public Class formZenriliaDxer
             LabelTime9.Text = DateAdd(DateInterval.Minute, intOffSet(9), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate9.Text = DateAdd(DateInterval.Minute, intOffSet(9), utcNow4).ToLongDateString
-        strUtcDiff(9) = OffSetStr.ToString
+        strUtcDiff(9) = OffSetStr
         LabelUtcDiff9.Text = strUtcDiff(9)
 
         China()
-        strZone(10) = ZoneStr.ToString
+        strZone(10) = ZoneStr
         LabelZone10.Text = strZone(10)
         intOffSet(10) = OffSetInt
         If bln12on = True Then
@@ -374,11 +372,11 @@ Public Class formZenriliaDxer
             LabelTime10.Text = DateAdd(DateInterval.Minute, intOffSet(10), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate10.Text = DateAdd(DateInterval.Minute, intOffSet(10), utcNow4).ToLongDateString
-        strUtcDiff(10) = OffSetStr.ToString
+        strUtcDiff(10) = OffSetStr
         LabelUtcDiff10.Text = strUtcDiff(10)
 
         Egypt()
-        strZone(11) = ZoneStr.ToString
+        strZone(11) = ZoneStr
         LabelZone11.Text = strZone(11)
         intOffSet(11) = OffSetInt
         If bln12on = True Then
@@ -387,11 +385,11 @@ Public Class formZenriliaDxer
             LabelTime11.Text = DateAdd(DateInterval.Minute, intOffSet(11), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate11.Text = DateAdd(DateInterval.Minute, intOffSet(11), utcNow4).ToLongDateString
-        strUtcDiff(11) = OffSetStr.ToString
+        strUtcDiff(11) = OffSetStr
         LabelUtcDiff11.Text = strUtcDiff(11)
 
         Fiji()
-        strZone(12) = ZoneStr.ToString
+        strZone(12) = ZoneStr
         LabelZone12.Text = strZone(12)
         intOffSet(12) = OffSetInt
         If bln12on = True Then
@@ -400,11 +398,11 @@ Public Class formZenriliaDxer
             LabelTime12.Text = DateAdd(DateInterval.Minute, intOffSet(12), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate12.Text = DateAdd(DateInterval.Minute, intOffSet(12), utcNow4).ToLongDateString
-        strUtcDiff(12) = OffSetStr.ToString
+        strUtcDiff(12) = OffSetStr
         LabelUtcDiff12.Text = strUtcDiff(12)
 
         Korea()
-        strZone(13) = ZoneStr.ToString
+        strZone(13) = ZoneStr
         LabelZone13.Text = strZone(13)
         intOffSet(13) = OffSetInt
         If bln12on = True Then
@@ -413,11 +411,11 @@ Public Class formZenriliaDxer
             LabelTime13.Text = DateAdd(DateInterval.Minute, intOffSet(13), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate13.Text = DateAdd(DateInterval.Minute, intOffSet(13), utcNow4).ToLongDateString
-        strUtcDiff(13) = OffSetStr.ToString
+        strUtcDiff(13) = OffSetStr
         LabelUtcDiff13.Text = strUtcDiff(13)
 
         Russian()
-        strZone(14) = ZoneStr.ToString
+        strZone(14) = ZoneStr
         LabelZone14.Text = strZone(14)
         intOffSet(14) = OffSetInt
         If bln12on = True Then
@@ -426,7 +424,7 @@ Public Class formZenriliaDxer
             LabelTime14.Text = DateAdd(DateInterval.Minute, intOffSet(14), utcNow4).ToString("HH:mm:ss")
         End If
         LabelDate14.Text = DateAdd(DateInterval.Minute, intOffSet(14), utcNow4).ToLongDateString
-        strUtcDiff(14) = OffSetStr.ToString
+        strUtcDiff(14) = OffSetStr
         LabelUtcDiff14.Text = strUtcDiff(14)
     End Sub
 
@@ -525,7 +523,7 @@ Public Class formZenriliaDxer
         ' SelectedClock 0 to 14 matches "Clock 1" to "Clock 15", grbxClock1 to grbxClock15 and
         ' label suffixes 0 to 14. The index is always one less than the clock number.
         If SelectedClock = 0 Then
-            strZone(0) = ZoneStr.ToString
+            strZone(0) = ZoneStr
             LabelZone0.Text = strZone(0)
             intOffSet(0) = OffSetInt
             If bln12on = True Then
@@ -534,10 +532,10 @@ Public Class formZenriliaDxer
                 LabelTime0.Text = DateAdd(DateInterval.Minute, intOffSet(0), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate0.Text = DateAdd(DateInterval.Minute, intOffSet(0), utcNow4).ToLongDateString
-            strUtcDiff(0) = OffSetStr.ToString
+            strUtcDiff(0) = OffSetStr
             LabelUtcDiff0.Text = strUtcDiff(0)
         ElseIf SelectedClock = 1 Then
-            strZone(1) = ZoneStr.ToString
+            strZone(1) = ZoneStr
             LabelZone1.Text = strZone(1)
             intOffSet(1) = OffSetInt
             If bln12on = True Then
@@ -546,10 +544,10 @@ Public Class formZenriliaDxer
                 LabelTime1.Text = DateAdd(DateInterval.Minute, intOffSet(1), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate1.Text = DateAdd(DateInterval.Minute, intOffSet(1), utcNow4).ToLongDateString
-            strUtcDiff(1) = OffSetStr.ToString
+            strUtcDiff(1) = OffSetStr
             LabelUtcDiff1.Text = strUtcDiff(1)
         ElseIf SelectedClock = 2 Then
-            strZone(2) = ZoneStr.ToString
+            strZone(2) = ZoneStr
             LabelZone2.Text = strZone(2)
             intOffSet(2) = OffSetInt
             If bln12on = True Then
@@ -558,10 +556,10 @@ Public Class formZenriliaDxer
                 LabelTime2.Text = DateAdd(DateInterval.Minute, intOffSet(2), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate2.Text = DateAdd(DateInterval.Minute, intOffSet(2), utcNow4).ToLongDateString
-            strUtcDiff(2) = OffSetStr.ToString
+            strUtcDiff(2) = OffSetStr
             LabelUtcDiff2.Text = strUtcDiff(2)
         ElseIf SelectedClock = 3 Then
-            strZone(3) = ZoneStr.ToString
+            strZone(3) = ZoneStr
             LabelZone3.Text = strZone(3)
             intOffSet(3) = OffSetInt
             If bln12on = True Then
@@ -570,10 +568,10 @@ Public Class formZenriliaDxer
                 LabelTime3.Text = DateAdd(DateInterval.Minute, intOffSet(3), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate3.Text = DateAdd(DateInterval.Minute, intOffSet(3), utcNow4).ToLongDateString
-            strUtcDiff(3) = OffSetStr.ToString
+            strUtcDiff(3) = OffSetStr
             LabelUtcDiff3.Text = strUtcDiff(3)
         ElseIf SelectedClock = 4 Then
-            strZone(4) = ZoneStr.ToString
+            strZone(4) = ZoneStr
             LabelZone4.Text = strZone(4)
             intOffSet(4) = OffSetInt
             If bln12on = True Then
@@ -582,10 +580,10 @@ Public Class formZenriliaDxer
                 LabelTime4.Text = DateAdd(DateInterval.Minute, intOffSet(4), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate4.Text = DateAdd(DateInterval.Minute, intOffSet(4), utcNow4).ToLongDateString
-            strUtcDiff(4) = OffSetStr.ToString
+            strUtcDiff(4) = OffSetStr
             LabelUtcDiff4.Text = strUtcDiff(4)
         ElseIf SelectedClock = 5 Then
-            strZone(5) = ZoneStr.ToString
+            strZone(5) = ZoneStr
             LabelZone5.Text = strZone(5)
             intOffSet(5) = OffSetInt
             If bln12on = True Then
@@ -594,10 +592,10 @@ Public Class formZenriliaDxer
                 LabelTime5.Text = DateAdd(DateInterval.Minute, intOffSet(5), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate5.Text = DateAdd(DateInterval.Minute, intOffSet(5), utcNow4).ToLongDateString
-            strUtcDiff(5) = OffSetStr.ToString
+            strUtcDiff(5) = OffSetStr
             LabelUtcDiff5.Text = strUtcDiff(5)
         ElseIf SelectedClock = 6 Then
-            strZone(6) = ZoneStr.ToString
+            strZone(6) = ZoneStr
             LabelZone6.Text = strZone(6)
             intOffSet(6) = OffSetInt
             If bln12on = True Then
@@ -606,10 +604,10 @@ Public Class formZenriliaDxer
                 LabelTime6.Text = DateAdd(DateInterval.Minute, intOffSet(6), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate6.Text = DateAdd(DateInterval.Minute, intOffSet(6), utcNow4).ToLongDateString
-            strUtcDiff(6) = OffSetStr.ToString
+            strUtcDiff(6) = OffSetStr
             LabelUtcDiff6.Text = strUtcDiff(6)
         ElseIf SelectedClock = 7 Then
-            strZone(7) = ZoneStr.ToString
+            strZone(7) = ZoneStr
             LabelZone7.Text = strZone(7)
             intOffSet(7) = OffSetInt
             If bln12on = True Then
@@ -618,10 +616,10 @@ Public Class formZenriliaDxer
                 LabelTime7.Text = DateAdd(DateInterval.Minute, intOffSet(7), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate7.Text = DateAdd(DateInterval.Minute, intOffSet(7), utcNow4).ToLongDateString
-            strUtcDiff(7) = OffSetStr.ToString
+            strUtcDiff(7) = OffSetStr
             LabelUtcDiff7.Text = strUtcDiff(7)
         ElseIf SelectedClock = 8 Then
-            strZone(8) = ZoneStr.ToString
+            strZone(8) = ZoneStr
             LabelZone8.Text = strZone(8)
             intOffSet(8) = OffSetInt
             If bln12on = True Then
@@ -630,10 +628,10 @@ Public Class formZenriliaDxer
                 LabelTime8.Text = DateAdd(DateInterval.Minute, intOffSet(8), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate8.Text = DateAdd(DateInterval.Minute, intOffSet(8), utcNow4).ToLongDateString
-            strUtcDiff(8) = OffSetStr.ToString
+            strUtcDiff(8) = OffSetStr
             LabelUtcDiff8.Text = strUtcDiff(8)
         ElseIf SelectedClock = 9 Then
-            strZone(9) = ZoneStr.ToString
+            strZone(9) = ZoneStr
             LabelZone9.Text = strZone(9)
             intOffSet(9) = OffSetInt
             If bln12on = True Then
@@ -642,10 +640,10 @@ Public Class formZenriliaDxer
                 LabelTime9.Text = DateAdd(DateInterval.Minute, intOffSet(9), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate9.Text = DateAdd(DateInterval.Minute, intOffSet(9), utcNow4).ToLongDateString
-            strUtcDiff(9) = OffSetStr.ToString
+            strUtcDiff(9) = OffSetStr
             LabelUtcDiff9.Text = strUtcDiff(9)
         ElseIf SelectedClock = 10 Then
-            strZone(10) = ZoneStr.ToString
+            strZone(10) = ZoneStr
             LabelZone10.Text = strZone(10)
             intOffSet(10) = OffSetInt
             If bln12on = True Then
@@ -654,10 +652,10 @@ Public Class formZenriliaDxer
                 LabelTime10.Text = DateAdd(DateInterval.Minute, intOffSet(10), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate10.Text = DateAdd(DateInterval.Minute, intOffSet(10), utcNow4).ToLongDateString
-            strUtcDiff(10) = OffSetStr.ToString
+            strUtcDiff(10) = OffSetStr
             LabelUtcDiff10.Text = strUtcDiff(10)
         ElseIf SelectedClock = 11 Then
-            strZone(11) = ZoneStr.ToString
+            strZone(11) = ZoneStr
             LabelZone11.Text = strZone(11)
             intOffSet(11) = OffSetInt
             If bln12on = True Then
@@ -666,10 +664,10 @@ Public Class formZenriliaDxer
                 LabelTime11.Text = DateAdd(DateInterval.Minute, intOffSet(11), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate11.Text = DateAdd(DateInterval.Minute, intOffSet(11), utcNow4).ToLongDateString
-            strUtcDiff(11) = OffSetStr.ToString
+            strUtcDiff(11) = OffSetStr
             LabelUtcDiff11.Text = strUtcDiff(11)
         ElseIf SelectedClock = 12 Then
-            strZone(12) = ZoneStr.ToString
+            strZone(12) = ZoneStr
             LabelZone12.Text = strZone(12)
             intOffSet(12) = OffSetInt
             If bln12on = True Then
@@ -678,10 +676,10 @@ Public Class formZenriliaDxer
                 LabelTime12.Text = DateAdd(DateInterval.Minute, intOffSet(12), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate12.Text = DateAdd(DateInterval.Minute, intOffSet(12), utcNow4).ToLongDateString
-            strUtcDiff(12) = OffSetStr.ToString
+            strUtcDiff(12) = OffSetStr
             LabelUtcDiff12.Text = strUtcDiff(12)
         ElseIf SelectedClock = 13 Then
-            strZone(13) = ZoneStr.ToString
+            strZone(13) = ZoneStr
             LabelZone13.Text = strZone(13)
             intOffSet(13) = OffSetInt
             If bln12on = True Then
@@ -690,10 +688,10 @@ Public Class formZenriliaDxer
                 LabelTime13.Text = DateAdd(DateInterval.Minute, intOffSet(13), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate13.Text = DateAdd(DateInterval.Minute, intOffSet(13), utcNow4).ToLongDateString
-            strUtcDiff(13) = OffSetStr.ToString
+            strUtcDiff(13) = OffSetStr
             LabelUtcDiff13.Text = strUtcDiff(13)
         ElseIf SelectedClock = 14 Then
-            strZone(14) = ZoneStr.ToString
+            strZone(14) = ZoneStr
             LabelZone14.Text = strZone(14)
             intOffSet(14) = OffSetInt
             If bln12on = True Then
@@ -702,7 +700,7 @@ Public Class formZenriliaDxer
                 LabelTime14.Text = DateAdd(DateInterval.Minute, intOffSet(14), utcNow4).ToString("HH:mm:ss")
             End If
             LabelDate14.Text = DateAdd(DateInterval.Minute, intOffSet(14), utcNow4).ToLongDateString
-            strUtcDiff(14) = OffSetStr.ToString
+            strUtcDiff(14) = OffSetStr
             LabelUtcDiff14.Text = strUtcDiff(14)
         End If
         ' The sound plays in the background so the click does not hold up the form. It plays even
