@@ -563,7 +563,6 @@ Partial Public Class FormLogClock
         lbxContact.Items.Clear()
 
         'Open the file directory from MyReader file
-
         Using MyReader As New TextFieldParser(foldPast)
             MyReader.TextFieldType = FieldType.Delimited
             MyReader.SetDelimiters(":")
