@@ -24,186 +24,181 @@ Partial Public Class FormLogClock
         If Not IsNumeric(tbxFreq.Text) Then Exit Sub
         dbiFreq = tbxFreq.Text
 
-        If tbxFreq.Text <> "" Then
-
-            If tbxFreq.Text.Contains(".") = True Then
-                ' A value with a point but no fraction is reduced to a whole number. For example,
-                ' "7040.000" becomes "7040." after trimming zeros, then "7040" after trimming the
-                ' point.
-                If tbxFreq.Text = Int(tbxFreq.Text) Then
-                    tbxFreq.Text = tbxFreq.Text.Trim("0")
-                    tbxFreq.Text = tbxFreq.Text.Trim(".")
-
-                Else
-                    ' For example, "14074.5" becomes "14,074.500" here. The next line turns it
-                    ' into "14074.500".
-                    tbxFreq.Text = FormatNumber(tbxFreq.Text, 3) 'this will properly display our frequency properly in the freq box and options box.
-                    tbxFreq.Text = tbxFreq.Text.Replace(",", "") 'need to remove comma else frequency will not show in list box. 
-                End If
-            End If
-
-            ' This normalised text is what gets stored and compared. "14074.5" and "14074.500"
-            ' therefore count as the same entry.
-            Dim strNewFreq As String = tbxFreq.Text
-
-            ' cmbFreq holds every frequency added on any band, so it serves as the duplicate
-            ' check. A match only reselects the existing entry in its band list and adds nothing.
-            For Each item As String In cmbFreq.Items
-                If item = strNewFreq Then
-                    ' Band edges are in kHz, both edges inclusive. Any value outside every range goes to
-                    ' Other.
-                    ' These ranges must stay the same as those in the add path below.
-                    If dbiFreq >= 1800 And dbiFreq <= 2000 Then
-                        lbx160.Visible = True
-                        lbx160.Focus()
-                        lbx160.SelectedItem = tbxFreq.Text
-                        rb160.Checked = True
-
-                    ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
-                        lbx80.Visible = True
-                        lbx80.Focus()
-                        lbx80.SelectedItem = tbxFreq.Text
-                        rb80.Checked = True
-
-                    ElseIf dbiFreq >= 5332 And dbiFreq <= 5405 Then
-                        lbx60.Visible = True
-                        lbx60.Focus()
-                        lbx60.SelectedItem = tbxFreq.Text
-                        rb60.Checked = True
-
-                    ElseIf dbiFreq >= 7000 And dbiFreq <= 7300 Then
-                        lbx40.Visible = True
-                        lbx40.Focus()
-                        lbx40.SelectedItem = tbxFreq.Text
-                        rb40.Checked = True
-
-                    ElseIf dbiFreq >= 14000 And dbiFreq <= 14350 Then
-                        lbx20.Visible = True
-                        lbx20.Focus()
-                        lbx20.SelectedItem = tbxFreq.Text
-                        rb20.Checked = True
-
-                    ElseIf dbiFreq >= 28000 And dbiFreq <= 29700 Then
-                        lbx10.Visible = True
-                        lbx10.Focus()
-                        lbx10.SelectedItem = tbxFreq.Text
-                        rb10.Checked = True
-
-                    ElseIf dbiFreq >= 50000 And dbiFreq <= 54000 Then
-                        lbx6m.Visible = True
-                        lbx6m.Focus()
-                        lbx6m.SelectedItem = tbxFreq.Text
-                        rb6m.Checked = True
-
-                    ElseIf dbiFreq >= 144000 And dbiFreq <= 148000 Then
-                        lbx2m.Visible = True
-                        lbx2m.Focus()
-                        lbx2m.SelectedItem = tbxFreq.Text
-                        rb2m.Checked = True
-
-                    ElseIf dbiFreq >= 420000 And dbiFreq <= 450000 Then
-                        lbx70cm.Visible = True
-                        lbx70cm.Focus()
-                        lbx70cm.SelectedItem = tbxFreq.Text
-                        rb70cm.Checked = True
-
-                    Else
-                        lbxOther.Visible = True
-                        lbxOther.Focus()
-                        lbxOther.SelectedItem = tbxFreq.Text
-                        rbOther.Checked = True
-
-                    End If
-                    ' rb160_Click handles all ten band buttons and redraws for whichever one is
-                    ' checked. Return stops the add path below from adding the frequency a second
-                    ' time.
-                    rb160_Click(sender, e)
-                    Return
-
-                End If
-            Next
-
-            'below this line only gets activated when the frequency being added is not found in the listbox/combobox scrollbar items
-
-            If dbiFreq >= 1800 And dbiFreq <= 2000 Then
-                lbx160.Visible = True
-                lbx160.Items.Add(tbxFreq.Text)
-                lbx160.Focus()
-                lbx160.SelectedItem = tbxFreq.Text
-                rb160.Checked = True
-
-            ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
-                lbx80.Visible = True
-                lbx80.Items.Add(tbxFreq.Text)
-                lbx80.Focus()
-                lbx80.SelectedItem = tbxFreq.Text
-                rb80.Checked = True
-
-            ElseIf dbiFreq >= 5332 And dbiFreq <= 5405 Then
-                lbx60.Visible = True
-                lbx60.Items.Add(tbxFreq.Text)
-                lbx60.Focus()
-                lbx60.SelectedItem = tbxFreq.Text
-                rb60.Checked = True
-
-            ElseIf dbiFreq >= 7000 And dbiFreq <= 7300 Then
-                lbx40.Visible = True
-                lbx40.Items.Add(tbxFreq.Text)
-                lbx40.Focus()
-                lbx40.SelectedItem = tbxFreq.Text
-                rb40.Checked = True
-
-            ElseIf dbiFreq >= 14000 And dbiFreq <= 14350 Then
-                lbx20.Visible = True
-                lbx20.Items.Add(tbxFreq.Text)
-                lbx20.Focus()
-                lbx20.SelectedItem = tbxFreq.Text
-                rb20.Checked = True
-
-            ElseIf dbiFreq >= 28000 And dbiFreq <= 29700 Then
-                lbx10.Visible = True
-                lbx10.Items.Add(tbxFreq.Text)
-                lbx10.Focus()
-                lbx10.SelectedItem = tbxFreq.Text
-                rb10.Checked = True
-
-            ElseIf dbiFreq >= 50000 And dbiFreq <= 54000 Then
-                lbx6m.Visible = True
-                lbx6m.Items.Add(tbxFreq.Text)
-                lbx6m.Focus()
-                lbx6m.SelectedItem = tbxFreq.Text
-                rb6m.Checked = True
-
-            ElseIf dbiFreq >= 144000 And dbiFreq <= 148000 Then
-                lbx2m.Visible = True
-                lbx2m.Items.Add(tbxFreq.Text)
-                lbx2m.Focus()
-                lbx2m.SelectedItem = tbxFreq.Text
-                rb2m.Checked = True
-
-            ElseIf dbiFreq >= 420000 And dbiFreq <= 450000 Then
-                lbx70cm.Visible = True
-                lbx70cm.Items.Add(tbxFreq.Text)
-                lbx70cm.Focus()
-                lbx70cm.SelectedItem = tbxFreq.Text
-                rb70cm.Checked = True
+        If tbxFreq.Text.Contains(".") = True Then
+            ' A value with a point but no fraction is reduced to a whole number. For example,
+            ' "7040.000" becomes "7040." after trimming zeros, then "7040" after trimming the
+            ' point.
+            If tbxFreq.Text = Int(tbxFreq.Text) Then
+                tbxFreq.Text = tbxFreq.Text.Trim("0")
+                tbxFreq.Text = tbxFreq.Text.Trim(".")
 
             Else
-                lbxOther.Visible = True
-                lbxOther.Items.Add(tbxFreq.Text)
-                lbxOther.Focus()
-                lbxOther.SelectedItem = tbxFreq.Text
-                rbOther.Checked = True
+                ' For example, "14074.5" becomes "14,074.500" here. The next line turns it
+                ' into "14074.500".
+                tbxFreq.Text = FormatNumber(tbxFreq.Text, 3) 'this will properly display our frequency properly in the freq box and options box.
+                tbxFreq.Text = tbxFreq.Text.Replace(",", "") 'need to remove comma else frequency will not show in list box. 
+            End If
+        End If
+
+        ' This normalised text is what gets stored and compared. "14074.5" and "14074.500"
+        ' therefore count as the same entry.
+        Dim strNewFreq As String = tbxFreq.Text
+
+        ' cmbFreq holds every frequency added on any band, so it serves as the duplicate
+        ' check. A match only reselects the existing entry in its band list and adds nothing.
+        For Each item As String In cmbFreq.Items
+            If item = strNewFreq Then
+                ' Band edges are in kHz, both edges inclusive. Any value outside every range goes to
+                ' Other.
+                ' These ranges must stay the same as those in the add path below.
+                If dbiFreq >= 1800 And dbiFreq <= 2000 Then
+                    lbx160.Visible = True
+                    lbx160.Focus()
+                    lbx160.SelectedItem = tbxFreq.Text
+                    rb160.Checked = True
+
+                ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
+                    lbx80.Visible = True
+                    lbx80.Focus()
+                    lbx80.SelectedItem = tbxFreq.Text
+                    rb80.Checked = True
+
+                ElseIf dbiFreq >= 5332 And dbiFreq <= 5405 Then
+                    lbx60.Visible = True
+                    lbx60.Focus()
+                    lbx60.SelectedItem = tbxFreq.Text
+                    rb60.Checked = True
+
+                ElseIf dbiFreq >= 7000 And dbiFreq <= 7300 Then
+                    lbx40.Visible = True
+                    lbx40.Focus()
+                    lbx40.SelectedItem = tbxFreq.Text
+                    rb40.Checked = True
+
+                ElseIf dbiFreq >= 14000 And dbiFreq <= 14350 Then
+                    lbx20.Visible = True
+                    lbx20.Focus()
+                    lbx20.SelectedItem = tbxFreq.Text
+                    rb20.Checked = True
+
+                ElseIf dbiFreq >= 28000 And dbiFreq <= 29700 Then
+                    lbx10.Visible = True
+                    lbx10.Focus()
+                    lbx10.SelectedItem = tbxFreq.Text
+                    rb10.Checked = True
+
+                ElseIf dbiFreq >= 50000 And dbiFreq <= 54000 Then
+                    lbx6m.Visible = True
+                    lbx6m.Focus()
+                    lbx6m.SelectedItem = tbxFreq.Text
+                    rb6m.Checked = True
+
+                ElseIf dbiFreq >= 144000 And dbiFreq <= 148000 Then
+                    lbx2m.Visible = True
+                    lbx2m.Focus()
+                    lbx2m.SelectedItem = tbxFreq.Text
+                    rb2m.Checked = True
+
+                ElseIf dbiFreq >= 420000 And dbiFreq <= 450000 Then
+                    lbx70cm.Visible = True
+                    lbx70cm.Focus()
+                    lbx70cm.SelectedItem = tbxFreq.Text
+                    rb70cm.Checked = True
+
+                Else
+                    lbxOther.Visible = True
+                    lbxOther.Focus()
+                    lbxOther.SelectedItem = tbxFreq.Text
+                    rbOther.Checked = True
+
+                End If
+                ' rb160_Click handles all ten band buttons and redraws for whichever one is
+                ' checked. Return stops the add path below from adding the frequency a second
+                ' time.
+                rb160_Click(sender, e)
+                Return
 
             End If
+        Next
 
-            ' Added to cmbFreq only on this new-frequency path, so later adds of the same value
-            ' are found by the loop above.
-            cmbFreq.Items.Add(tbxFreq.Text)
-            rb160_Click(sender, e)
+        'below this line only gets activated when the frequency being added is not found in the listbox/combobox scrollbar items
+
+        If dbiFreq >= 1800 And dbiFreq <= 2000 Then
+            lbx160.Visible = True
+            lbx160.Items.Add(tbxFreq.Text)
+            lbx160.Focus()
+            lbx160.SelectedItem = tbxFreq.Text
+            rb160.Checked = True
+
+        ElseIf dbiFreq >= 3500 And dbiFreq <= 4000 Then
+            lbx80.Visible = True
+            lbx80.Items.Add(tbxFreq.Text)
+            lbx80.Focus()
+            lbx80.SelectedItem = tbxFreq.Text
+            rb80.Checked = True
+
+        ElseIf dbiFreq >= 5332 And dbiFreq <= 5405 Then
+            lbx60.Visible = True
+            lbx60.Items.Add(tbxFreq.Text)
+            lbx60.Focus()
+            lbx60.SelectedItem = tbxFreq.Text
+            rb60.Checked = True
+
+        ElseIf dbiFreq >= 7000 And dbiFreq <= 7300 Then
+            lbx40.Visible = True
+            lbx40.Items.Add(tbxFreq.Text)
+            lbx40.Focus()
+            lbx40.SelectedItem = tbxFreq.Text
+            rb40.Checked = True
+
+        ElseIf dbiFreq >= 14000 And dbiFreq <= 14350 Then
+            lbx20.Visible = True
+            lbx20.Items.Add(tbxFreq.Text)
+            lbx20.Focus()
+            lbx20.SelectedItem = tbxFreq.Text
+            rb20.Checked = True
+
+        ElseIf dbiFreq >= 28000 And dbiFreq <= 29700 Then
+            lbx10.Visible = True
+            lbx10.Items.Add(tbxFreq.Text)
+            lbx10.Focus()
+            lbx10.SelectedItem = tbxFreq.Text
+            rb10.Checked = True
+
+        ElseIf dbiFreq >= 50000 And dbiFreq <= 54000 Then
+            lbx6m.Visible = True
+            lbx6m.Items.Add(tbxFreq.Text)
+            lbx6m.Focus()
+            lbx6m.SelectedItem = tbxFreq.Text
+            rb6m.Checked = True
+
+        ElseIf dbiFreq >= 144000 And dbiFreq <= 148000 Then
+            lbx2m.Visible = True
+            lbx2m.Items.Add(tbxFreq.Text)
+            lbx2m.Focus()
+            lbx2m.SelectedItem = tbxFreq.Text
+            rb2m.Checked = True
+
+        ElseIf dbiFreq >= 420000 And dbiFreq <= 450000 Then
+            lbx70cm.Visible = True
+            lbx70cm.Items.Add(tbxFreq.Text)
+            lbx70cm.Focus()
+            lbx70cm.SelectedItem = tbxFreq.Text
+            rb70cm.Checked = True
+
+        Else
+            lbxOther.Visible = True
+            lbxOther.Items.Add(tbxFreq.Text)
+            lbxOther.Focus()
+            lbxOther.SelectedItem = tbxFreq.Text
+            rbOther.Checked = True
 
         End If
 
+        ' Added to cmbFreq only on this new-frequency path, so later adds of the same value
+        ' are found by the loop above.
+        cmbFreq.Items.Add(tbxFreq.Text)
+        rb160_Click(sender, e)
 
     End Sub
 
